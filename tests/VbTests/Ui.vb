@@ -53,6 +53,11 @@ Module Ui
         Return texts
     End Function
 
+    ''' <summary>Clicks a check box as the user does: it toggles and raises Click.</summary>
+    Sub Toggle(box As CheckBox)
+        box.GetType().GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(box, {EventArgs.Empty})
+    End Sub
+
     ''' <summary>Pumps the message loop for the given time, so that timers tick.</summary>
     Sub Pump(milliseconds As Integer)
         Dim until = DateTime.Now.AddMilliseconds(milliseconds)
