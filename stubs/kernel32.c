@@ -46,15 +46,6 @@ unsigned SetEvent(unsigned h)
     return e != 0;
 }
 
-unsigned ResetEvent(unsigned h)
-{
-    pthread_mutex_lock(&lock);
-    struct event *e = lookup(h);
-    if (e) e->signaled = 0;
-    pthread_mutex_unlock(&lock);
-    return e != 0;
-}
-
 unsigned WaitForSingleObject(unsigned h, unsigned ms)
 {
     struct timespec until;
