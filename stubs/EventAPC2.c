@@ -1,7 +1,7 @@
 /*
  * Stand-in for "EventAPC2.dll": RegisterApcFunc makes an auto-reset event (through the kernel32
- * stand-in), hands its handle back and starts a thread that calls the program's callback each
- * time the event is set; RemoveApcFunc stops that thread.
+ * stand-in), hands its handle back and starts a thread that waits on it and, each time the event
+ * is set, calls the program's callback; RemoveApcFunc stops that thread.
  */
 #include <pthread.h>
 #include <stdlib.h>
@@ -22,12 +22,22 @@ static struct apc {
 } *apcs;
 static pthread_mutex_t lock = PTHREAD_MUTEX_INITIALIZER;
 
+static void *call(void *arg)
+{
+    struct apc *a = arg;
+    a->func(a->param);
+    return 0;
+}
+
+/* The callback runs on a short-lived thread, so this waiting thread never enters managed code
+ * and does not keep the program's process alive after its window closes. */
 static void *run(void *arg)
 {
     struct apc *a = arg;
+    pthread_t t;
     while (!a->stop)
-        if (WaitForSingleObject(a->event, 100) == 0 && !a->stop)
-            a->func(a->param);
+        if (WaitForSingleObject(a->event, 100) == 0 && !a->stop && !pthread_create(&t, 0, call, a))
+            pthread_join(t, 0);
     return 0;
 }
 

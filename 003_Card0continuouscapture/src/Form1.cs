@@ -241,6 +241,7 @@ namespace Card_0_continuous_capture
 			//1.Check Active channek number i register setting
 			if (ChScanNum == 0) {
 				MessageBox.Show("Please set active board 0 at least 1 scanning channel");
+				btnActive.Text = "Active";
 				return;
 			}
 			//2.Radim memory allocate & parameter setting
@@ -253,6 +254,7 @@ namespace Card_0_continuous_capture
 			RetValue = P180X.ActiveBoard((short)(nudActiveBoard.Value));
 			if (RetValue != 0) {
 				MessageBox.Show("Can't active" + nudActiveBoard.Value);
+				btnActive.Text = "Active";
 				return;
 			}
 			//Show Scale lable

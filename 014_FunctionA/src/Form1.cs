@@ -338,11 +338,13 @@ namespace Function_A
             if (ChScanNum0 == 0)
             {
                 MessageBox.Show("Please set active board 0 at least 1 scanning channel");
+                btnActive.Text = "Active";
                 return;
             }
             if (ChScanNum1 == 0)
             {
                 MessageBox.Show("Please set active board 1 at least 1 scanning channel");
+                btnActive.Text = "Active";
                 return;
             }
             // The table holds the width of each range. Halving it gives the bipolar limit, and 1
@@ -381,12 +383,14 @@ namespace Function_A
             if (RetValue != 0)
             {
                 MessageBox.Show("Can't active" + nudActiveBoard0.Value);
+                btnActive.Text = "Active";
                 return;
             }
             RetValue = P180X.ActiveBoard((Int16)nudActiveBoard1.Value);
             if (RetValue != 0)
             {
                 MessageBox.Show("Can't active" + nudActiveBoard1.Value);
+                btnActive.Text = "Active";
                 return;
             }
             pgbPercent0.Value = 0;

@@ -311,6 +311,7 @@ namespace MagicScan
                 if (nudActiveBoard0.Value == nudActiveBoard1.Value)
                 {
                     MessageBox.Show("Please active different board at the same time");
+                    btnActive.Text = "Active";
                     return;
                 }
             }
@@ -318,6 +319,7 @@ namespace MagicScan
             if (RetValue != 0)
             {
                 MessageBox.Show("Can't active" + nudActiveBoard0.Value.ToString());
+                btnActive.Text = "Active";
                 return;
             }
             else
@@ -375,6 +377,7 @@ namespace MagicScan
                 if (ChScanNum0 == 0)
                 {
                     MessageBox.Show("Please set active board 0 at least 1 scanning channel");
+                    btnActive.Text = "Active";
                     return;
                 }
                 else if (RetValue != 0)
@@ -479,6 +482,7 @@ namespace MagicScan
                     if (ChScanNum1 == 0)
                     {
                         MessageBox.Show("Please set active board 1 at least 1 scanning channel");
+                        btnActive.Text = "Active";
                         return;
                     }
                     else if (RetValue != 0)

@@ -70,6 +70,7 @@ public class CaptureTests
         {
             Ui.Find<ComboBox>(f, "cbxRedLine").SelectedIndex = 0;
             Assert.Equal(new[] { "Please set active board 0 at least 1 scanning channel" }, Ui.Boxes(() => Ui.Click(f, "btnActive")));
+            Assert.Equal("Active", Ui.Find<Button>(f, "btnActive").Text);
         }
     }
 
@@ -99,6 +100,7 @@ public class CaptureTests
         {
             Ui.Find<ComboBox>(f, "cbxRedLine0").SelectedIndex = 0;
             Assert.Equal(new[] { "Please set active board 0 at least 1 scanning channel" }, Ui.Boxes(() => Ui.Click(f, "btnActive")));
+            Assert.Equal("Active", Ui.Find<Button>(f, "btnActive").Text);
         }
     }
 }

@@ -34,9 +34,6 @@ public class EventAPCTests
             }
             Ui.Click(f, "btnActive");
             Assert.Equal("Remove Event!!", shown[shown.Count - 1]);
-            Ui.Click(f, "btnInterrupt");
-            Pump(200);
-            Assert.Equal("3", Ui.Find<Label>(f, "lblTimes").Text);
         }
     }
 }

@@ -35,6 +35,10 @@ public class MagicScanTests
         {
             Ui.Find<ComboBox>(f, "cbxRedLine0").SelectedIndex = 0;
             Assert.Equal(new[] { "Please set active board 0 at least 1 scanning channel" }, Ui.Boxes(() => Ui.Click(f, "btnActive")));
+            Assert.Equal("Active", Ui.Find<Button>(f, "btnActive").Text);
+            Ui.Find<NumericUpDown>(f, "nudActiveBoard1").Value = 0;
+            Assert.Equal(new[] { "Please active different board at the same time" }, Ui.Boxes(() => Ui.Click(f, "btnActive")));
+            Assert.Equal("Active", Ui.Find<Button>(f, "btnActive").Text);
         }
     }
 
