@@ -28,6 +28,7 @@ namespace ADsPolling
             {
                 MessageBox.Show("PCI-180X INITIAL ERROR!!");
                 this.Close();
+                return;
             }
             if (TotalBoard == 1)
             {
@@ -88,7 +89,8 @@ namespace ADsPolling
     	    {
     		    // Upper limit is the table value / 2, doubled for range index 8 and above. For
     		    // example, index 0 on an L card gives 10 / 2 * 1 = 5 V, and index 8 gives 5 / 2 *
-    		    // 2 = 5 V.
+    		    // 2 = 5 V. The plot spans the same doubled range, from the lower label to the
+    		    // upper one with 0 V in the middle.
     		    lblBoard0VUp.Text = ((InputRangeTable[cbxCardType0.SelectedIndex / 2][cbxInputRange0.SelectedIndex] / 2) * (1 << (int)(cbxInputRange0.SelectedIndex / 8))).ToString() + " V";
     		    lblBoard0VDown.Text = ((InputRangeTable[cbxCardType0.SelectedIndex / 2][cbxInputRange0.SelectedIndex] / 2) * (1 << (int)(cbxInputRange0.SelectedIndex / 8)) * (-1)).ToString() + " V";
 
@@ -99,7 +101,7 @@ namespace ADsPolling
     		    RetValue = P180X.DelayUs(23);
 
     		    RetValue = P180X.AdsPolling(fbuffer0, (short)(nudSamplingAmount.Value));
-    		    PictureBox_DrawLines(pbxShow0, Pens.Blue, fbuffer0, 0, (int)nudSamplingAmount.Value, InputRangeTable[cbxCardType0.SelectedIndex / 2][cbxInputRange0.SelectedIndex]);
+    		    PictureBox_DrawLines(pbxShow0, Pens.Blue, fbuffer0, 0, (int)nudSamplingAmount.Value, InputRangeTable[cbxCardType0.SelectedIndex / 2][cbxInputRange0.SelectedIndex] * (1 << (int)(cbxInputRange0.SelectedIndex / 8)));
     	    }
 
     	    if (ckbBoardEnable1.Checked)
@@ -117,7 +119,7 @@ namespace ADsPolling
     		    RetValue = P180X.SetChannelConfig(channel, config);
     		    RetValue = P180X.DelayUs(23);
     		    RetValue = P180X.AdsPolling(fbuffer1,(short)(nudSamplingAmount.Value));
-    		    PictureBox_DrawLines(pbxShow1, Pens.Red, fbuffer1, 0, (int)nudSamplingAmount.Value, InputRangeTable[cbxCardType1.SelectedIndex / 2][cbxInputRange1.SelectedIndex]);
+    		    PictureBox_DrawLines(pbxShow1, Pens.Red, fbuffer1, 0, (int)nudSamplingAmount.Value, InputRangeTable[cbxCardType1.SelectedIndex / 2][cbxInputRange1.SelectedIndex] * (1 << (int)(cbxInputRange1.SelectedIndex / 8)));
     	    }
         }
         /// <summary>
@@ -152,7 +154,7 @@ namespace ADsPolling
     		    cbxInputRange0.Items.Add("   -10 ~ +10");
     		    cbxInputRange0.Items.Add("    -1 ~ +1");
     		    cbxInputRange0.Items.Add("  -0.1 ~ +0.1");
-    		    cbxInputRange0.Items.Add("-0.001 ~ +0.001");
+    		    cbxInputRange0.Items.Add(" -0.01 ~ +0.01");
     		    cbxInputRange0.Items.Add("     0 ~ +5");
     		    cbxInputRange0.Items.Add("     0 ~ 0.5");
     		    cbxInputRange0.Items.Add("     0 ~ 0.05");
@@ -183,7 +185,7 @@ namespace ADsPolling
     		    cbxInputRange1.Items.Add("   -10 ~ +10");
     		    cbxInputRange1.Items.Add("    -1 ~ +1");
     		    cbxInputRange1.Items.Add("  -0.1 ~ +0.1");
-    		    cbxInputRange1.Items.Add("-0.001 ~ +0.001");
+    		    cbxInputRange1.Items.Add(" -0.01 ~ +0.01");
     		    cbxInputRange1.Items.Add("     0 ~ +5");
     		    cbxInputRange1.Items.Add("     0 ~ 0.5");
     		    cbxInputRange1.Items.Add("     0 ~ 0.05");
@@ -213,7 +215,7 @@ namespace ADsPolling
 
             // For example, width 536 and 200 samples give 2.68 px per sample.
             double Xinterval = ((double)Table.Width) / ((double)DataNum);
-            // The table value fills the full picture height and 0 V sits mid-height. For example,
+            // Vrange fills the full picture height and 0 V sits mid-height. For example,
             // height 170 and Vrange 10 give 17 px per volt, so +5 V lands at y = 0.
             double Ymultiple = Table.Height / Vrange;
             double Yorg = Table.Height / 2;
@@ -232,6 +234,7 @@ namespace ADsPolling
                 g.DrawLine(LineColor, Org.X, Org.Y, Dst.X, Dst.Y);
                 Org = Dst;
             }
+            g.Dispose();
 
         }
         private void Form1_FormClosed(object sender, FormClosedEventArgs e)

@@ -66,6 +66,7 @@ namespace Card_0_1_continuous_capture
             {
                 MessageBox.Show("PCI-180X INITIAL ERROR!!");
                 Close();
+                return;
             }
             else if (TotalBoard < 2)
             {
@@ -207,6 +208,7 @@ namespace Card_0_1_continuous_capture
                 grfx.DrawLine(LineColor, p1.X, p1.Y, p2.X, p2.Y);
                 p1 = p2;
             }
+            grfx.Dispose();
         }
         /// <summary>
         /// Shared by both card type boxes. It rebuilds both range lists and resets both selections
@@ -248,7 +250,7 @@ namespace Card_0_1_continuous_capture
                 cbxInputRange0.Items.Add("   -10 ~ +10");      //index =  4 
                 cbxInputRange0.Items.Add("    -1 ~ +1");       //index =  5 
                 cbxInputRange0.Items.Add("  -0.1 ~ +0.1");     //index =  6 
-                cbxInputRange0.Items.Add("-0.001 ~ +0.001");   //index =  7 
+                cbxInputRange0.Items.Add(" -0.01 ~ +0.01");   //index =  7 
                 cbxInputRange0.Items.Add("     0 ~ +5");       //index =  8 
                 cbxInputRange0.Items.Add("     0 ~ 0.5");      //index =  9 
                 cbxInputRange0.Items.Add("     0 ~ 0.05");     //index = 10
@@ -283,7 +285,7 @@ namespace Card_0_1_continuous_capture
                 cbxInputRange1.Items.Add("   -10 ~ +10");      //index =  4 
                 cbxInputRange1.Items.Add("    -1 ~ +1");       //index =  5 
                 cbxInputRange1.Items.Add("  -0.1 ~ +0.1");     //index =  6 
-                cbxInputRange1.Items.Add("-0.001 ~ +0.001");   //index =  7 
+                cbxInputRange1.Items.Add(" -0.01 ~ +0.01");   //index =  7 
                 cbxInputRange1.Items.Add("     0 ~ +5");       //index =  8 
                 cbxInputRange1.Items.Add("     0 ~ 0.5");      //index =  9 
                 cbxInputRange1.Items.Add("     0 ~ 0.05");     //index = 10
@@ -372,8 +374,6 @@ namespace Card_0_1_continuous_capture
             Application.DoEvents();
             //設定模式參數 
             int Num, i;
-            Graphics g0 = pbxShow0.CreateGraphics();
-            Graphics g1 = pbxShow1.CreateGraphics();
             GetChConfig();
             // Zero channels would give empty buffers and nothing to draw, so each card must have
             // at least one channel.
@@ -424,6 +424,8 @@ namespace Card_0_1_continuous_capture
             if (RetValue != 0)
             {
                 MessageBox.Show("The Return Error Code = " + RetValue.ToString());
+                btnActive.Text = "Active";
+                return;
             }
             //----------------------Card 1--------------------------
             RetValue = p180x_Ns.P180X.ActiveBoard((short)nudActiveBoard1.Value);     //Active Board
@@ -453,6 +455,9 @@ namespace Card_0_1_continuous_capture
             if (RetValue != 0)
             {
                 MessageBox.Show("The Return Error Code = " + RetValue.ToString());
+                p180x_Ns.P180X.Card0_Stop();
+                btnActive.Text = "Active";
+                return;
             }
             // Runs until either card reports status 8 or the button text is no longer "Stop". The
             // text changes when a second click on the button is handled inside DoEvents.
@@ -463,7 +468,7 @@ namespace Card_0_1_continuous_capture
                 RetValue = p180x_Ns.P180X.Card0_ReadStatus(fbuffer0, fbuffer1, out P1, out P2, out Status0);
                 if (RetValue == 0)
                 {
-                    g0.Clear(pbxShow0.BackColor);         //清除畫面 
+                    using (Graphics g0 = pbxShow0.CreateGraphics()) g0.Clear(pbxShow0.BackColor);         //清除畫面 
                     Num = 0;
                     
                     //對要取樣的模式做題示性動作 
@@ -482,8 +487,10 @@ namespace Card_0_1_continuous_capture
                     }
 
                     // Lets Stop and Exit clicks, and repaints, be handled while this loop holds
-                    // the UI thread.
+                    // the UI thread. Exit has closed the driver and disposed the form, so nothing
+                    // is left to stop or draw.
                     Application.DoEvents();
+                    if (IsDisposed) return;
                     // 輸出結果 
                 }
                 else if (Status0 == 8)
@@ -494,7 +501,7 @@ namespace Card_0_1_continuous_capture
                 RetValue = p180x_Ns.P180X.Card1_ReadStatus(fbuffer2, fbuffer3, out P1, out P2, out Status1);
                 if (RetValue == 0)
                 {
-                    g1.Clear(pbxShow1.BackColor);         //清除畫面 
+                    using (Graphics g1 = pbxShow1.CreateGraphics()) g1.Clear(pbxShow1.BackColor);         //清除畫面 
                     Num = 0;
 
                     //對要取樣的模式做題示性動作 
@@ -509,6 +516,7 @@ namespace Card_0_1_continuous_capture
                     }
 
                     Application.DoEvents();
+                    if (IsDisposed) return;
                     // 輸出結果 
 
                 }

@@ -64,6 +64,7 @@ namespace Card_0_continuous_capture
 			if (P180X.DriverInit(out TotalBoard) != 0) {
 				MessageBox.Show("PCI-180X INITIAL ERROR!!");
 				Close();
+				return;
 			}
 
 			//Show TotalBoard
@@ -145,6 +146,7 @@ namespace Card_0_continuous_capture
 				g.DrawLine(LineColor, CurPoint.X, CurPoint.Y, NextPoint.X, NextPoint.Y);
 				CurPoint = NextPoint;
 			}
+			g.Dispose();
 		}
 
 		private void cbxCardType_SelectedIndexChanged(System.Object sender, System.EventArgs e)
@@ -172,7 +174,7 @@ namespace Card_0_continuous_capture
 				cbxInputRange.Items.Add("   -10 ~ +10");
 				cbxInputRange.Items.Add("    -1 ~ +1");
 				cbxInputRange.Items.Add("  -0.1 ~ +0.1");
-				cbxInputRange.Items.Add("-0.001 ~ +0.001");
+				cbxInputRange.Items.Add(" -0.01 ~ +0.01");
 				cbxInputRange.Items.Add("     0 ~ +5");
 				cbxInputRange.Items.Add("     0 ~ 0.5");
 				cbxInputRange.Items.Add("     0 ~ 0.05");
@@ -234,7 +236,6 @@ namespace Card_0_continuous_capture
 			}
 			txbConnectInfo.Visible = false;
 			Application.DoEvents();
-			Graphics g = pbxShow.CreateGraphics();
 			//The Active Channel Parameter
 			GetChConfig();
 
@@ -278,6 +279,8 @@ namespace Card_0_continuous_capture
 			RetValue = P180X.Card0_StartScan(SamplingRate, ChannelStatus, config, SamplingAmount);
 			if (RetValue != 0) {
 				MessageBox.Show("The Return Error Code = " + RetValue);
+				btnActive.Text = "Active";
+				return;
 			}
 
 			do {
@@ -285,7 +288,7 @@ namespace Card_0_continuous_capture
 				RetValue = P180X.Card0_ReadStatus(fbuffer0, fbuffer1, out P1, out P2, out Status);
 				if (RetValue == 0) {
 					//6.Clear pic box
-					g.Clear(pbxShow.BackColor);
+					using (Graphics g = pbxShow.CreateGraphics()) g.Clear(pbxShow.BackColor);
 
 					ayyStartNum = 0;
 					//7.Draw channel indivadual(Read Array Data for PictureBox) 
@@ -296,8 +299,10 @@ namespace Card_0_continuous_capture
 							ayyStartNum += 1;
 						}
 					}
-					// Lets the Stop or Exit click run, which ends the loop.
+					// Lets the Stop or Exit click run, which ends the loop. Exit has closed the
+					// driver and disposed the form, so nothing is left to stop or draw.
 					Application.DoEvents();
+					if (IsDisposed) return;
 				} else if (Status == 8) {
 					MessageBox.Show("The Return Error Code = " + Status);
 				}

@@ -67,11 +67,12 @@ Public Class Form1
         End If
 
         ' The mA choice is enabled only when both bit 2 (UP) and bit 1 (5V) are set. Otherwise
-        ' only the mA button is disabled, and the V button keeps its current state.
+        ' the V button is checked and the mA button disabled.
         If ((JumperSetting And &H6) = &H6) Then
             rdbB1CH1_OutputV.Enabled = True
             rdbB1CH1_OutputmA.Enabled = True
         Else
+            rdbB1CH1_OutputV.Checked = True
             rdbB1CH1_OutputmA.Enabled = False
         End If
 
@@ -99,6 +100,7 @@ Public Class Form1
             rdbB1CH2_OutputV.Enabled = True
             rdbB1CH2_OutputmA.Enabled = True
         Else
+            rdbB1CH2_OutputV.Checked = True
             rdbB1CH2_OutputmA.Enabled = False
         End If
 
@@ -134,6 +136,7 @@ Public Class Form1
                 rdbB2CH1_OutputV.Enabled = True
                 rdbB2CH1_OutputmA.Enabled = True
             Else
+                rdbB2CH1_OutputV.Checked = True
                 rdbB2CH1_OutputmA.Enabled = False
             End If
 
@@ -159,6 +162,7 @@ Public Class Form1
                 rdbB2CH2_OutputV.Enabled = True
                 rdbB2CH2_OutputmA.Enabled = True
             Else
+                rdbB2CH2_OutputV.Checked = True
                 rdbB2CH2_OutputmA.Enabled = False
             End If
 

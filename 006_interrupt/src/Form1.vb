@@ -1,7 +1,7 @@
 Module Module1
 
     Public Declare Sub Sleep Lib "kernel32" Alias "Sleep" (ByVal dwMilliseconds As Integer)
-    Public Const INFINITE = &HFFFF
+    Public Const INFINITE = &HFFFFFFFF
     Public Const WAIT_OBJECT_0 = 0
 
     Public Declare Function SleepEx Lib "kernel32" Alias "SleepEx" (ByVal dwMilliseconds As Integer, ByVal bAlertable As Integer) As Integer
@@ -52,6 +52,7 @@ Public Class Form1
         wRetVal = PISODIO_GetConfigAddressSpace(ActiveBoard, wBaseAddr, wIrq, wSubVendor, wSubDevice, wSubAux, wSlotBus, wSlotDevice)
         If (wRetVal <> 0) Then
             MessageBox.Show("Get Config-Address-Space Error !!")
+            cbxActiveBoard.Enabled = True
             Exit Sub
         Else
 
@@ -66,6 +67,7 @@ Public Class Form1
 
             If (hEvent = 0) Then
                 lxbShow.Items.Add("Create Event Error!!")
+                cbxActiveBoard.Enabled = True
                 Exit Sub
             Else
                 lxbShow.Items.Add("Create Event OK!!")
@@ -78,6 +80,10 @@ Public Class Form1
             wRetVal = PISODIO_IntInstall(ActiveBoard, hEvent, PortA, 1)
             If (wRetVal <> 0) Then
                 lxbShow.Items.Add("Interrupt Install Error!!")
+                ' No interrupt would set the event, so the pulses and waits below are skipped.
+                CloseHandle(hEvent)
+                cbxActiveBoard.Enabled = True
+                Exit Sub
             Else
                 lxbShow.Items.Add("Interrupt Install OK!!")
             End If
@@ -103,7 +109,11 @@ Public Class Form1
                 ' first to show progress while waiting.
                 Application.DoEvents()
                 dwWaitRet = WaitForSingleObject(hEvent, INFINITE)
-                lxbShow.Items.Add("   Got Event !!")
+                If dwWaitRet = WAIT_OBJECT_0 Then
+                    lxbShow.Items.Add("   Got Event !!")
+                Else
+                    lxbShow.Items.Add("   Wait Event Error!!")
+                End If
                 lxbShow.Items.Add("  ")
                 Application.DoEvents()
             Next i
@@ -130,8 +140,11 @@ Public Class Form1
     End Sub
 
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
-        PISODIO_DriverClose()
         Close()
+    End Sub
+
+    Private Sub Form1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        PISODIO_DriverClose()
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -140,6 +153,7 @@ Public Class Form1
         If (wInitialCode <> 0) Then
             MessageBox.Show("Driver initialize error!!!")
             Me.Close()
+            Exit Sub
         End If
 
         Dim i As Integer

@@ -25,6 +25,7 @@ Public Class Form1
             If wRetCode <> 0 Then
                 MessageBox.Show("Get Config-Address-Space Error !!")
                 Me.Close()
+                Exit Sub
             End If
 
             'Enable all Digital Outputs function
@@ -53,9 +54,13 @@ Public Class Form1
     End Sub
 
     Private Sub btnExit_Click(sender As Object, e As EventArgs) Handles btnExit.Click
-        'Close driver-handle of PISODIO Driver
-        PISODIO_DriverClose()
         Me.Close()
+    End Sub
+
+    Private Sub Form1_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        'Close driver-handle of PISODIO Driver
+        Timer1.Stop()
+        PISODIO_DriverClose()
     End Sub
 
     Private Sub From1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -77,6 +82,7 @@ Public Class Form1
         If (wInitialCode <> 0) Then
             MessageBox.Show("Driver initialize error!!!")
             Me.Close()
+            Exit Sub
         End If
         'Search PCI-bus card
         Dim wRetCode As Int16

@@ -20,11 +20,13 @@ Public Partial Class Form1
 		If PCIM512_DriverInit() <> 0 Then
 			MessageBox.Show("PCI-M512 INITIAL ERROR!!", "ERROR")
 			Me.Close()
+			Return
 		End If
 
 		If PCIM512_DetectBoards() < 2 Then
 			MessageBox.Show("Please plug at least 2 PCI-M512", "ERROR")
 			Me.Close()
+			Return
 		End If
 
 
@@ -64,10 +66,15 @@ Public Partial Class Form1
 
 	Private Sub btnActive_Click(sender As Object, e As EventArgs) Handles btnActive.Click
 		' The hex text is parsed as a signed 16-bit value, so "AAAA" gives -21846. The mask keeps
-		' the low 16 bits, giving 43690 (&HAAAA). More than four hex digits throws an overflow
-		' error.
-		DoValue1 = Convert.ToInt16(tbxDigitalOut1.Text, 16) And &HFFFF
-		DoValue2 = Convert.ToInt16(tbxDigitalOut2.Text, 16) And &HFFFF
+		' the low 16 bits, giving 43690 (&HAAAA). Empty or non-hex text, or more than four hex
+		' digits, is refused before either board is written.
+		Try
+			DoValue1 = Convert.ToInt16(tbxDigitalOut1.Text, 16) And &HFFFF
+			DoValue2 = Convert.ToInt16(tbxDigitalOut2.Text, 16) And &HFFFF
+		Catch
+			MessageBox.Show("Please enter 1 to 4 hex digits for each board", "ERROR")
+			Return
+		End Try
 
 		dwBoardNo = 1
 		' Each board's outputs are written before its inputs are read.

@@ -4,8 +4,11 @@ Public Class Form1
     Dim rtn As Integer
 
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
-        PCIM512.PCIM512_CloseAll()
         Me.Close()
+    End Sub
+
+    Private Sub Form1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        PCIM512.PCIM512_CloseAll()
     End Sub
 
     Private Sub btnGetConfig_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetConfig.Click
@@ -20,6 +23,7 @@ Public Class Form1
         i = PCIM512.PCIM512_DriverInit()
         If Not i = 0 Then
             MessageBox.Show("DriverInit error!!!")
+            Exit Sub
         End If
 
         dwBoardNo = Convert.ToInt32(nudActiveBoard.Value)

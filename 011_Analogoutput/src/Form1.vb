@@ -61,6 +61,7 @@ Public Class Form1
             rdbCH1_OutputV.Enabled = True
             rdbCH1_OutputmA.Enabled = True
         Else
+            rdbCH1_OutputV.Checked = True
             rdbCH1_OutputmA.Enabled = False
         End If
 
@@ -85,6 +86,7 @@ Public Class Form1
             rdbCH2_OutputV.Enabled = True
             rdbCH2_OutputmA.Enabled = True
         Else
+            rdbCH2_OutputV.Checked = True
             rdbCH2_OutputmA.Enabled = False
         End If
     End Sub

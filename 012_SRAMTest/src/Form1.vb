@@ -14,6 +14,7 @@ Public Class Form1
         If dwStatus <> PCIM512.NoError Then
             MessageBox.Show("PCI-M512 INITIAL ERROR!!")
             Me.Close()
+            Exit Sub
         End If
         ' DetectBoards returns a count, so it is shown and used as the upper bound of
         ' nudActiveBoard rather than compared with NoError.
@@ -53,8 +54,14 @@ Public Class Form1
         dwOffset = Convert.ToInt32(nudOffset.Value)
         ' Parsed as hexadecimal. Up to eight digits fit, and values of 80000000 or above come out
         ' negative with the same bits, e.g. a5a5a5a5 gives -1515870811. Text that is not hex, or
-        ' is longer than eight digits, throws.
-        dwData = Convert.ToInt32(tbxSRAMWrite.Text, 16)
+        ' is longer than eight digits, is refused and the board closed again.
+        Try
+            dwData = Convert.ToInt32(tbxSRAMWrite.Text, 16)
+        Catch
+            MessageBox.Show("Please enter 1 to 8 hex digits")
+            dwStatus = PCIM512_CloseBoard(dwBoardNo)
+            Exit Sub
+        End Try
 
         ' Modes 1, 2 and 3 select byte, word and double word. nudMode is limited to that range.
         Select Case dwMode
@@ -68,6 +75,9 @@ Public Class Form1
                 ' &HFFFFFFFF is the Integer -1, so this mask keeps all 32 bits.
                 dwStatus = PCIM512_WriteSramDword(dwBoardNo, dwOffset, dwData And &HFFFFFFFF)
         End Select
+        If dwStatus <> PCIM512.NoError Then
+            MessageBox.Show("Write SRAM error on Board " & dwBoardNo.ToString)
+        End If
 
 
         dwStatus = PCIM512_CloseBoard(dwBoardNo)
@@ -110,6 +120,10 @@ Public Class Form1
                 lblSRAMRead.Text = Convert.ToString(iData, 16)
 
         End Select
+        If dwStatus <> PCIM512.NoError Then
+            lblSRAMRead.Text = ""
+            MessageBox.Show("Read SRAM error on Board " & dwBoardNo.ToString)
+        End If
         dwStatus = PCIM512_CloseBoard(dwBoardNo)
     End Sub
 End Class

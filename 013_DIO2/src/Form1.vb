@@ -136,8 +136,11 @@ Public Class Form1
     End Sub
 
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
-        PISODIO.PISODIO_DriverClose()
         Me.Close()
+    End Sub
+
+    Private Sub Form1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        PISODIO.PISODIO_DriverClose()
     End Sub
 
     Private Sub cbxActiveBoard_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbxActiveBoard.SelectedIndexChanged

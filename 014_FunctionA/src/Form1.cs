@@ -51,6 +51,7 @@ namespace Function_A
             {
                 MessageBox.Show("PCI-180X INITIAL ERROR!!");
                 Close();
+                return;
             }
             else if (TotalBoard < 2)
             {
@@ -111,6 +112,7 @@ namespace Function_A
                 myGraphic.DrawLine(LineColor, pts1.X, pts1.Y, pts2.X, pts2.Y);
                 pts1 = pts2;
             }
+            myGraphic.Dispose();
 
         }
 
@@ -148,7 +150,7 @@ namespace Function_A
                 cbxInputRange0.Items.Add("   -10 ~ +10");
                 cbxInputRange0.Items.Add("    -1 ~ +1");
                 cbxInputRange0.Items.Add("  -0.1 ~ +0.1");
-                cbxInputRange0.Items.Add("-0.001 ~ +0.001");
+                cbxInputRange0.Items.Add(" -0.01 ~ +0.01");
                 cbxInputRange0.Items.Add("     0 ~ +5");
                 cbxInputRange0.Items.Add("     0 ~ 0.5");
                 cbxInputRange0.Items.Add("     0 ~ 0.05");
@@ -179,7 +181,7 @@ namespace Function_A
                 cbxInputRange1.Items.Add("   -10 ~ +10");
                 cbxInputRange1.Items.Add("    -1 ~ +1");
                 cbxInputRange1.Items.Add("  -0.1 ~ +0.1");
-                cbxInputRange1.Items.Add("-0.001 ~ +0.001");
+                cbxInputRange1.Items.Add(" -0.01 ~ +0.01");
                 cbxInputRange1.Items.Add("     0 ~ +5");
                 cbxInputRange1.Items.Add("     0 ~ 0.5");
                 cbxInputRange1.Items.Add("     0 ~ 0.05");
@@ -256,20 +258,21 @@ namespace Function_A
             Int16 selectInputRange0 = (Int16)(cbxInputRange0.SelectedIndex + ((cbxCardType0.SelectedIndex / 2) * 16));
             if (cbxRedLine0.SelectedIndex > 0)
             {
-                // Item 0 is "EMPTY", so item n selects channel n - 1.
+                // Item 0 is "EMPTY", so item n selects channel n - 1. A channel already picked in
+                // an earlier box is scanned and counted once.
                 ChannelStatus0[(cbxRedLine0.SelectedIndex - 1)] = 1;
                 config0[(cbxRedLine0.SelectedIndex - 1)] = selectInputRange0;
                 ChannelColor0[(cbxRedLine0.SelectedIndex - 1)] = Pens.Red;
                 ChScanNum0 = (byte)(ChScanNum0 + 1);
             }
-            if (cbxBlueLine0.SelectedIndex > 0)
+            if (cbxBlueLine0.SelectedIndex > 0 && ChannelStatus0[(cbxBlueLine0.SelectedIndex - 1)] == 0)
             {
                 ChannelStatus0[(cbxBlueLine0.SelectedIndex - 1)] = 1;
                 config0[(cbxBlueLine0.SelectedIndex - 1)] = selectInputRange0;
                 ChannelColor0[(cbxBlueLine0.SelectedIndex - 1)] = Pens.Blue;
                 ChScanNum0 = (byte)(ChScanNum0 + 1);
             }
-            if (cbxGreenLine0.SelectedIndex > 0)
+            if (cbxGreenLine0.SelectedIndex > 0 && ChannelStatus0[(cbxGreenLine0.SelectedIndex - 1)] == 0)
             {
                 ChannelStatus0[(cbxGreenLine0.SelectedIndex - 1)] = 1;
                 config0[(cbxGreenLine0.SelectedIndex - 1)] = selectInputRange0;
@@ -285,14 +288,14 @@ namespace Function_A
                 ChannelColor1[(cbxRedLine1.SelectedIndex - 1)] = Pens.Red;
                 ChScanNum1 = (byte)(ChScanNum1 + 1);
             }
-            if (cbxBlueLine1.SelectedIndex > 0)
+            if (cbxBlueLine1.SelectedIndex > 0 && ChannelStatus1[(cbxBlueLine1.SelectedIndex - 1)] == 0)
             {
                 ChannelStatus1[(cbxBlueLine1.SelectedIndex - 1)] = 1;
                 config1[(cbxBlueLine1.SelectedIndex - 1)] = selectInputRange1;
                 ChannelColor1[(cbxBlueLine1.SelectedIndex - 1)] = Pens.Blue;
                 ChScanNum1 = (byte)(ChScanNum1 + 1);
             }
-            if (cbxGreenLine1.SelectedIndex > 0)
+            if (cbxGreenLine1.SelectedIndex > 0 && ChannelStatus1[(cbxGreenLine1.SelectedIndex - 1)] == 0)
             {
                 ChannelStatus1[(cbxGreenLine1.SelectedIndex - 1)] = 1;
                 config1[(cbxGreenLine1.SelectedIndex - 1)] = selectInputRange1;
@@ -331,9 +334,6 @@ namespace Function_A
 
             Int32 Index;
             Int32 j;
-            // These Graphics objects only clear the boxes; each draw call creates its own.
-            Graphics gh = pbxShow0.CreateGraphics();
-            Graphics gh1 = pbxShow1.CreateGraphics();
             GetChConfig();
             if (ChScanNum0 == 0)
             {
@@ -416,6 +416,16 @@ namespace Function_A
             // A single call starts both boards. Each count is samples × channels and matches the
             // length of its buffer.
             RetValue = P180X.FunA_Start(SamplingRate0, ChannelStatus0, config0, fbuffer0, (Int32)(nudSamplingAmount0.Value * ChScanNum0), SamplingRate1, ChannelStatus1, config1, fbuffer1, (Int32)(nudSamplingAmount1.Value * ChScanNum1), Priority);
+            if (RetValue != 0)
+            {
+                MessageBox.Show("The Return Error Code = " + RetValue);
+                pgbPercent0.Visible = false;
+                lblPercent0.Visible = false;
+                pgbPercent1.Visible = false;
+                lblPercent1.Visible = false;
+                btnActive.Text = "Active";
+                return;
+            }
             StartTime = DateTime.Now;
             // This polls every 500 ms until the status equals 0x80 or the button text is no longer
             // "Stop". DoEvents lets a second click on the button run inside this loop, and that
@@ -427,20 +437,23 @@ namespace Function_A
                 // Raising the estimate to the elapsed value keeps the ratio at or below 1, so the
                 // progress value stays at or under 100. A ProgressBar throws if Value exceeds
                 // Maximum.
-                if (TimeOffset.Seconds > EstimateTime0)
+                if (TimeOffset.TotalSeconds > EstimateTime0)
                 {
-                    EstimateTime0 = TimeOffset.Seconds;
+                    EstimateTime0 = (float)TimeOffset.TotalSeconds;
                 }
-                if (TimeOffset.Seconds > EstimateTime1)
+                if (TimeOffset.TotalSeconds > EstimateTime1)
                 {
-                    EstimateTime1 = TimeOffset.Seconds;
+                    EstimateTime1 = (float)TimeOffset.TotalSeconds;
                 }
 
-                pgbPercent0.Value = (Int32)(TimeOffset.Seconds / EstimateTime0 * 100);
+                pgbPercent0.Value = (Int32)(TimeOffset.TotalSeconds / EstimateTime0 * 100);
                 lblPercent0.Text = (pgbPercent0.Value).ToString() + "%";
-                pgbPercent1.Value = (Int32)(TimeOffset.Seconds / EstimateTime1 * 100);
+                pgbPercent1.Value = (Int32)(TimeOffset.TotalSeconds / EstimateTime1 * 100);
                 lblPercent1.Text = (pgbPercent1.Value).ToString() + "%";
                 Application.DoEvents();
+                // Exit has closed the driver and disposed the form, so nothing is left to stop or
+                // draw.
+                if (IsDisposed) return;
 
                 Thread.Sleep(500);
             } while (!((RetValue == 0x80) | (btnActive.Text != "Stop")));
@@ -474,7 +487,8 @@ namespace Function_A
                 }
             }
 
-            gh.Clear(pbxShow0.BackColor);
+            // These Graphics objects only clear the boxes; each draw call creates its own.
+            using (Graphics gh = pbxShow0.CreateGraphics()) gh.Clear(pbxShow0.BackColor);
             j = 0;
             // Blocks are matched to channels by walking the flags in ascending channel number.
             // Block j therefore goes to the j-th enabled channel, whichever colour box picked it.
@@ -486,7 +500,7 @@ namespace Function_A
                     j = (Int16)(j + 1);
                 }
             }
-            gh1.Clear(pbxShow1.BackColor);
+            using (Graphics gh1 = pbxShow1.CreateGraphics()) gh1.Clear(pbxShow1.BackColor);
             j = 0;
             for (Index = 0; Index <= 31; Index++)
             {

@@ -44,6 +44,7 @@ namespace M_Function_1
             {
                 MessageBox.Show("PCI-180X INITIAL ERROR!!");
                 Close();
+                return;
             }
             
             
@@ -135,7 +136,8 @@ namespace M_Function_1
                     MessageBox.Show("First Active Board Return Error Code = " + RetValue.ToString());                   
                 }
 
-                PictureBox_DrawLines(pbxShow0, Pens.Blue, fbuffer0, 0, AdNumber, InputRangeTable[cbxCardType0.SelectedIndex/2][cbxInputRange0.SelectedIndex]);
+                // The plot spans the labels, so indices 8 to 11 double the table value too.
+                PictureBox_DrawLines(pbxShow0, Pens.Blue, fbuffer0, 0, AdNumber, InputRangeTable[cbxCardType0.SelectedIndex/2][cbxInputRange0.SelectedIndex]*(1<<(cbxInputRange0.SelectedIndex/8)));
  
             }
 
@@ -173,7 +175,7 @@ namespace M_Function_1
                 }
 
 
-                PictureBox_DrawLines(pbxShow1, Pens.Red, fbuffer1, 0, AdNumber, InputRangeTable[cbxCardType1.SelectedIndex/2][cbxInputRange1.SelectedIndex]);
+                PictureBox_DrawLines(pbxShow1, Pens.Red, fbuffer1, 0, AdNumber, InputRangeTable[cbxCardType1.SelectedIndex/2][cbxInputRange1.SelectedIndex]*(1<<(cbxInputRange1.SelectedIndex/8)));
   
             }
         }
@@ -217,6 +219,7 @@ namespace M_Function_1
 
                 PLocation = PLocationNxt;
             }
+            Graph.Dispose();
 
         }
 
@@ -269,7 +272,7 @@ namespace M_Function_1
                 cbxInputRange0.Items.Add("   -10 ~ +10");
                 cbxInputRange0.Items.Add("    -1 ~ +1");
                 cbxInputRange0.Items.Add("  -0.1 ~ +0.1");
-                cbxInputRange0.Items.Add("-0.001 ~ +0.001");
+                cbxInputRange0.Items.Add(" -0.01 ~ +0.01");
                 cbxInputRange0.Items.Add("     0 ~ +5");
                 cbxInputRange0.Items.Add("     0 ~ 0.5");
                 cbxInputRange0.Items.Add("     0 ~ 0.05");
@@ -300,7 +303,7 @@ namespace M_Function_1
                 cbxInputRange1.Items.Add("   -10 ~ +10");
                 cbxInputRange1.Items.Add("    -1 ~ +1");
                 cbxInputRange1.Items.Add("  -0.1 ~ +0.1");
-                cbxInputRange1.Items.Add("-0.001 ~ +0.001");
+                cbxInputRange1.Items.Add(" -0.01 ~ +0.01");
                 cbxInputRange1.Items.Add("     0 ~ +5");
                 cbxInputRange1.Items.Add("     0 ~ 0.5");
                 cbxInputRange1.Items.Add("     0 ~ 0.05");

@@ -53,6 +53,7 @@ namespace M_Function_2
             {
                 MessageBox.Show("PCI-180X INITIAL ERROR!!");
                 Close();
+                return;
             }
             if (TotalBoard == 1)
             {
@@ -117,6 +118,7 @@ namespace M_Function_2
                 Graph.DrawLine(LineColor, st.X, st.Y, ed.X, ed.Y);
                 st = ed;
             }
+            Graph.Dispose();
         }
 
         private void Form1_FormClosed(object sender, FormClosedEventArgs e)
@@ -163,7 +165,7 @@ namespace M_Function_2
                 cbxInputRange0.Items.Add("   -10 ~ +10");
                 cbxInputRange0.Items.Add("    -1 ~ +1");
                 cbxInputRange0.Items.Add("  -0.1 ~ +0.1");
-                cbxInputRange0.Items.Add("-0.001 ~ +0.001");
+                cbxInputRange0.Items.Add(" -0.01 ~ +0.01");
                 cbxInputRange0.Items.Add("     0 ~ +5");
                 cbxInputRange0.Items.Add("     0 ~ 0.5");
                 cbxInputRange0.Items.Add("     0 ~ 0.05");
@@ -194,7 +196,7 @@ namespace M_Function_2
                 cbxInputRange1.Items.Add("   -10 ~ +10");
                 cbxInputRange1.Items.Add("    -1 ~ +1");
                 cbxInputRange1.Items.Add("  -0.1 ~ +0.1");
-                cbxInputRange1.Items.Add("-0.001 ~ +0.001");
+                cbxInputRange1.Items.Add(" -0.01 ~ +0.01");
                 cbxInputRange1.Items.Add("     0 ~ +5");
                 cbxInputRange1.Items.Add("     0 ~ 0.5");
                 cbxInputRange1.Items.Add("     0 ~ 0.05");

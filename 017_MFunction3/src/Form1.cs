@@ -46,6 +46,7 @@ namespace M_Function_3
             {
                 MessageBox.Show("PCI-180X INITIAL ERROR!!");
                 Close();
+                return;
             }
 
             // With a single board, the second group and its enable box stay disabled.
@@ -131,6 +132,7 @@ namespace M_Function_3
                 MyGraphics.DrawLine(LineColor, OldPoint.X, OldPoint.Y, NewPoint.X, NewPoint.Y);
                 OldPoint = NewPoint;
             }
+            MyGraphics.Dispose();
         }
 
         /// <summary>
@@ -166,7 +168,7 @@ namespace M_Function_3
                 cbxInputRange0.Items.Add("   -10 ~ +10");
                 cbxInputRange0.Items.Add("    -1 ~ +1");
                 cbxInputRange0.Items.Add("  -0.1 ~ +0.1");
-                cbxInputRange0.Items.Add("-0.001 ~ +0.001");
+                cbxInputRange0.Items.Add(" -0.01 ~ +0.01");
                 cbxInputRange0.Items.Add("     0 ~ +5");
                 cbxInputRange0.Items.Add("     0 ~ 0.5");
                 cbxInputRange0.Items.Add("     0 ~ 0.05");
@@ -197,7 +199,7 @@ namespace M_Function_3
                 cbxInputRange1.Items.Add("   -10 ~ +10");
                 cbxInputRange1.Items.Add("    -1 ~ +1");
                 cbxInputRange1.Items.Add("  -0.1 ~ +0.1");
-                cbxInputRange1.Items.Add("-0.001 ~ +0.001");
+                cbxInputRange1.Items.Add(" -0.01 ~ +0.01");
                 cbxInputRange1.Items.Add("     0 ~ +5");
                 cbxInputRange1.Items.Add("     0 ~ 0.5");
                 cbxInputRange1.Items.Add("     0 ~ 0.05");
@@ -361,11 +363,7 @@ namespace M_Function_3
 
         private void btnActive_Click(object sender, EventArgs e)
         {
-            Graphics MyGraphics0, MyGraphics1;
             int i, j;
-
-            MyGraphics0 = pbxShow0.CreateGraphics();
-            MyGraphics1 = pbxShow1.CreateGraphics();
 
             // The info text box sits exactly over pbxShow0. DoEvents lets it vanish before the
             // driver call blocks the UI thread.
@@ -428,14 +426,14 @@ namespace M_Function_3
             }
 
             j = 0;
-            MyGraphics0.Clear(pbxShow0.BackColor);
+            using (Graphics MyGraphics0 = pbxShow0.CreateGraphics()) MyGraphics0.Clear(pbxShow0.BackColor);
             for (i = 0; i <= 31; i++)
             {
                 if (ChannelStatus0[i] == 1)
                 {
-                    // Each block is scaled so the whole span of the selected range fills the
-                    // picture height.
-                    PictureBox_DrawLines(pbxShow0, ChannelColor0[i], fbuffer0, AdNumber * j, AdNumber, InputRangeTable[cbxCardType0.SelectedIndex / 2][cbxInputRange0.SelectedIndex]);
+                    // Each block is scaled so the span between the two labels fills the picture
+                    // height; indexes 8 to 11 double the table value, as the labels do.
+                    PictureBox_DrawLines(pbxShow0, ChannelColor0[i], fbuffer0, AdNumber * j, AdNumber, InputRangeTable[cbxCardType0.SelectedIndex / 2][cbxInputRange0.SelectedIndex] * (1 << (cbxInputRange0.SelectedIndex / 8)));
                     j += 1;
                 }
             }
@@ -468,12 +466,12 @@ namespace M_Function_3
                 }
 
                 j = 0;
-                MyGraphics1.Clear(pbxShow1.BackColor);
+                using (Graphics MyGraphics1 = pbxShow1.CreateGraphics()) MyGraphics1.Clear(pbxShow1.BackColor);
                 for (i = 0; i <= 31; i++)
                 {
                     if (ChannelStatus1[i] == 1)
                     {
-                        PictureBox_DrawLines(pbxShow1, ChannelColor1[i], fbuffer1, AdNumber * j, AdNumber, InputRangeTable[cbxCardType1.SelectedIndex / 2][cbxInputRange1.SelectedIndex]);
+                        PictureBox_DrawLines(pbxShow1, ChannelColor1[i], fbuffer1, AdNumber * j, AdNumber, InputRangeTable[cbxCardType1.SelectedIndex / 2][cbxInputRange1.SelectedIndex] * (1 << (cbxInputRange1.SelectedIndex / 8)));
                         j += 1;
                     }
                 }

@@ -42,6 +42,7 @@ namespace MagicScan
             {
                 MessageBox.Show("PCI-180X INITIAL ERROR!!");
                 Close();
+                return;
             }
             // With a single board the second group stays disabled; otherwise the second group
             // defaults to board number 1.
@@ -120,6 +121,7 @@ namespace MagicScan
                 graphics.DrawLine(LineColor, p1.X, p1.Y, p2.X, p2.Y);
                 p1 = p2;
             }
+            graphics.Dispose();
         }
 
         /// <summary>
@@ -155,7 +157,7 @@ namespace MagicScan
                 cbxInputRange0.Items.Add("   -10 ~ +10");
                 cbxInputRange0.Items.Add("    -1 ~ +1");
                 cbxInputRange0.Items.Add("  -0.1 ~ +0.1");
-                cbxInputRange0.Items.Add("-0.001 ~ +0.001");
+                cbxInputRange0.Items.Add(" -0.01 ~ +0.01");
                 cbxInputRange0.Items.Add("     0 ~ +5");
                 cbxInputRange0.Items.Add("     0 ~ 0.5");
                 cbxInputRange0.Items.Add("     0 ~ 0.05");
@@ -186,7 +188,7 @@ namespace MagicScan
                 cbxInputRange1.Items.Add("   -10 ~ +10");
                 cbxInputRange1.Items.Add("    -1 ~ +1");
                 cbxInputRange1.Items.Add("  -0.1 ~ +0.1");
-                cbxInputRange1.Items.Add("-0.001 ~ +0.001");
+                cbxInputRange1.Items.Add(" -0.01 ~ +0.01");
                 cbxInputRange1.Items.Add("     0 ~ +5");
                 cbxInputRange1.Items.Add("     0 ~ 0.5");
                 cbxInputRange1.Items.Add("     0 ~ 0.05");
@@ -298,8 +300,6 @@ namespace MagicScan
             Application.DoEvents();
             int i;
             int channelNumMax = 3;
-            Graphics graphics0 = pbxShow0.CreateGraphics();
-            Graphics graphics1 = pbxShow1.CreateGraphics();
             // There is room for up to three channels per board. Channel k's block starts at
             // SamplingAmount * k; with 200 samples, blue as the second channel starts at 200.
             fbuffer0 = new short[(int)nudSamplingAmount0.Value * channelNumMax];
@@ -399,11 +399,14 @@ namespace MagicScan
                     p180x_Ns.P180X.ReadScanStatus(out Status, out LowAlarm, out HighAlarm);
                     System.Threading.Thread.Sleep(10);
                     Application.DoEvents();
+                    // Exit has closed the driver and disposed the form, so nothing is left to
+                    // stop or draw.
+                    if (IsDisposed) return;
                 } while ((Status < 1) && (btnActive.Text == "Stop"));
                 // Runs both after completion and after a Stop click.
                 p180x_Ns.P180X.StopMagicScan();
 
-                graphics0.Clear(pbxShow0.BackColor);
+                using (Graphics graphics0 = pbxShow0.CreateGraphics()) graphics0.Clear(pbxShow0.BackColor);
                 // i counts drawn channels so each line reads its own buffer block, matching the
                 // ChScanNum0 order used when adding them.
                 i = 0;
@@ -500,10 +503,11 @@ namespace MagicScan
                         p180x_Ns.P180X.ReadScanStatus(out Status, out LowAlarm, out HighAlarm);
                         System.Threading.Thread.Sleep(10);
                         Application.DoEvents();
+                        if (IsDisposed) return;
                     } while ((Status < 1) && (btnActive.Text == "Stop"));
                     p180x_Ns.P180X.StopMagicScan();
 
-                    graphics1.Clear(pbxShow1.BackColor);
+                    using (Graphics graphics1 = pbxShow1.CreateGraphics()) graphics1.Clear(pbxShow1.BackColor);
                     i = 0;
 
                     if (cbxRedLine1.SelectedIndex != 0)

@@ -314,6 +314,7 @@ namespace Pre_trigger
 			Label4.Text = "SamplingRate(KHz) :";
 
 			nudSamplingRate0.Location = new Point(399, 26);
+			nudSamplingRate0.Minimum = new decimal(new int[] { 1, 0, 0, 0 });
 			nudSamplingRate0.Name = "nudSamplingRate0";
 			nudSamplingRate0.Size = new Size(42, 22);
 			nudSamplingRate0.TabIndex = 40;
@@ -492,6 +493,7 @@ namespace Pre_trigger
 			{
 				MessageBox.Show("PCI-180X INITIAL ERROR!!");
 				Close();
+				return;
 			}
 			lblTotalBoard.Text = TotalBoard.ToString();
 			nudActiveBoard0.Maximum = (decimal)(TotalBoard - 1);
@@ -551,6 +553,7 @@ namespace Pre_trigger
 					Prev = Next;
 				}
 			}
+			gs.Dispose();
 		}
 
 		private void cbxCardType0_SelectedIndexChanged(object sender, EventArgs e)
@@ -582,7 +585,7 @@ namespace Pre_trigger
 					cbxInputRange0.Items.Add("   -10 ~ +10");
 					cbxInputRange0.Items.Add("    -1 ~ +1");
 					cbxInputRange0.Items.Add("  -0.1 ~ +0.1");
-					cbxInputRange0.Items.Add("-0.001 ~ +0.001");
+					cbxInputRange0.Items.Add(" -0.01 ~ +0.01");
 					cbxInputRange0.Items.Add("     0 ~ +5");
 					cbxInputRange0.Items.Add("     0 ~ 0.5");
 					cbxInputRange0.Items.Add("     0 ~ 0.05");
@@ -647,10 +650,11 @@ namespace Pre_trigger
 			// loop starts.
 			Application.DoEvents();
 			int LineCount = 3;
-			Graphics gs = pbxShow0.CreateGraphics();
-			fbuffer0 = new short[(int)nudSamplingAmount0.Value * LineCount];
 			while (btnActive.Text == "Stop")
 			{
+				// Sized on each pass, so a sampling amount changed during a scan takes effect on
+				// the next one.
+				fbuffer0 = new short[(int)nudSamplingAmount0.Value * LineCount];
 				int i = 0;
 				// Zeroes all three channel blocks before each scan.
 				while ((decimal)i <= Decimal.Subtract(nudSamplingAmount0.Value * LineCount, 1m))
@@ -735,28 +739,31 @@ namespace Pre_trigger
 				{
 					P180X.ReadScanStatus(out Status, out LowAlarm, out HighAlarm);
 					Application.DoEvents();
+					// Exit has closed the driver and disposed the form, so nothing is left to stop
+					// or draw.
+					if (IsDisposed) return;
 					Thread.Sleep(20);
 				}
 				while (Status != 128 && btnActive.Text == "Stop");
 				// Runs whether the scan finished or Stop was pressed.
 				P180X.StopMagicScan();
-				gs.Clear(pbxShow0.BackColor);
+				using (Graphics gs = pbxShow0.CreateGraphics()) gs.Clear(pbxShow0.BackColor);
 				int CHnum = 0;
 				if (cbxRedLine0.SelectedIndex != 0)
 				{
-					// Plots SamplingAmount / Average points. For example, 200 samples with Average
-					// 4 draws 50 points.
-					PictureBox_DrawLines(pbxShow0, Pens.Red, fbuffer0, (int)(nudSamplingAmount0.Value * CHnum), (int)(nudSamplingAmount0.Value / Average));
+					// Plots this pass's SamplingAmount / Average points. For example, 200 samples
+					// with Average 4 draws 50 points.
+					PictureBox_DrawLines(pbxShow0, Pens.Red, fbuffer0, fbuffer0.Length / LineCount * CHnum, fbuffer0.Length / LineCount / Average);
 					CHnum++;
 				}
 				if (cbxBlueLine0.SelectedIndex != 0)
 				{
-					PictureBox_DrawLines(pbxShow0, Pens.Blue, fbuffer0, (int)(nudSamplingAmount0.Value * CHnum), (int)(nudSamplingAmount0.Value / Average));
+					PictureBox_DrawLines(pbxShow0, Pens.Blue, fbuffer0, fbuffer0.Length / LineCount * CHnum, fbuffer0.Length / LineCount / Average);
 					CHnum++;
 				}
 				if (cbxGreenLine0.SelectedIndex != 0)
 				{
-					PictureBox_DrawLines(pbxShow0, Pens.Teal, fbuffer0, (int)(nudSamplingAmount0.Value * CHnum), (int)(nudSamplingAmount0.Value / Average));
+					PictureBox_DrawLines(pbxShow0, Pens.Teal, fbuffer0, fbuffer0.Length / LineCount * CHnum, fbuffer0.Length / LineCount / Average);
 				}
 			}
 			btnActive.Text = "Active";

@@ -1,3 +1,4 @@
+using System.Drawing;
 using System.Linq;
 using System.Windows.Forms;
 using Xunit;
@@ -34,6 +35,13 @@ public class ADsPollingTests
                 Assert.All(volts, v => Assert.InRange(v, -5f, 5f));
                 Assert.True(volts.Max() - volts.Min() > 1, name + " holds the input's sine");
             }
+            // 0 ~ +2.5: the plot spans the labels, -2.5 V to 2.5 V, so the whole curve shows.
+            Ui.Find<ComboBox>(f, "cbxInputRange0").SelectedIndex = 9;
+            Ui.Find<NumericUpDown>(f, "nudSamplingAmount").Value = 1000;
+            Assert.Empty(Ui.Boxes(() => Ui.Click(f, "btnActive")));
+            Assert.Equal("-2.5 V", Ui.Find<Label>(f, "lblBoard0VDown").Text);
+            var box = Ui.Find<PictureBox>(f, "pbxShow0");
+            Assert.True(Ui.ColumnsWith(box, Color.Blue) > box.Width * 9 / 10, "the curve stays inside the picture");
         }
     }
 

@@ -35,6 +35,8 @@ public class CaptureTests
             AssertSine(wave0, 50, 50);
             Assert.NotEqual(wave0.Take(50), wave0.Skip(50));
             AssertSine(Ui.Field<short[]>(f, "fbuffer3"), 0, 50);
+            Assert.Empty(Ui.Boxes(button.PerformClick, tick => { if (tick == 6) Ui.Click(f, "btnExit"); }));
+            Assert.True(f.IsDisposed);
         }
     }
 
@@ -60,6 +62,8 @@ public class CaptureTests
             Assert.Equal("Active", button.Text);
             AssertSine(Ui.Field<short[]>(f, "fbuffer1"), 0, 50);
             Assert.Equal("5 V", Ui.Find<Label>(f, "lblBoardVUp").Text);
+            Assert.Empty(Ui.Boxes(button.PerformClick, tick => { if (tick == 6) Ui.Click(f, "btnExit"); }));
+            Assert.True(f.IsDisposed);
         }
     }
 
@@ -90,6 +94,19 @@ public class CaptureTests
             AssertSine(blocks, 500, 500);
             Assert.Equal(raw[1 + 2 * 7], blocks[500 + 7]);
             AssertSine(Ui.Field<short[]>(f, "fbuffer3"), 0, 500);
+        }
+    }
+
+    [Fact]
+    public void FunctionAScansAChannelPickedTwiceOnce()
+    {
+        using (var f = Ui.Start<Function_A.Form1>())
+        {
+            Ui.Find<ComboBox>(f, "cbxBlueLine0").SelectedIndex = 1;
+            Assert.Empty(Ui.Boxes(() => Ui.Click(f, "btnActive")));
+            short[] raw = Ui.Field<short[]>(f, "fbuffer0"), block = Ui.Field<short[]>(f, "fbuffer2");
+            Assert.Equal(500, block.Length);
+            Assert.Equal(raw, block);
         }
     }
 

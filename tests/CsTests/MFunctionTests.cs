@@ -1,3 +1,4 @@
+using System.Drawing;
 using System.Linq;
 using System.Windows.Forms;
 using Xunit;
@@ -20,6 +21,11 @@ public class MFunctionTests
                 Assert.Equal(5f, volts[45], 2);
                 Assert.Equal(0f, volts[135], 2);
             }
+            // 0 ~ +5: the labels read 5 V and -5 V, and the plot spans them.
+            Ui.Find<ComboBox>(f, "cbxInputRange0").SelectedIndex = 8;
+            Assert.Empty(Ui.Boxes(() => Ui.Click(f, "btnActive")));
+            var box = Ui.Find<PictureBox>(f, "pbxShow0");
+            Assert.True(Ui.ColumnsWith(box, Color.Blue) > box.Width * 9 / 10, "the 0 to 5 V sine stays inside the picture");
         }
     }
 
@@ -61,6 +67,11 @@ public class MFunctionTests
             Assert.Equal(5f, volts.Take(200).Max(), 1);
             Assert.True(volts.Take(200).Min() >= -0.01f, "input 0 holds the D/A sine, never below 0 V");
             Assert.True(volts.Skip(200).Min() < -1f, "channel 5 holds its external sine");
+            Ui.Find<ComboBox>(f, "cbxBlueLine0").SelectedIndex = 0;
+            Ui.Find<ComboBox>(f, "cbxInputRange0").SelectedIndex = 8;
+            Assert.Empty(Ui.Boxes(() => Ui.Click(f, "btnActive")));
+            var box = Ui.Find<PictureBox>(f, "pbxShow0");
+            Assert.True(Ui.ColumnsWith(box, Color.Red) > box.Width * 9 / 10, "the 0 to 5 V sine stays inside the picture");
         }
     }
 

@@ -53,13 +53,28 @@ public class MagicScanTests
             {
                 var codes = Ui.Field<short[]>(f, "fbuffer0");
                 if (codes.Skip(200).Take(200).Any(c => c != 0)) seen.Add(string.Join(",", codes.Take(200)));
+                if (tick == 6) Ui.Find<NumericUpDown>(f, "nudSamplingAmount0").Value = 1000;
                 if (tick == 12) button.PerformClick();
             }));
             Assert.Equal("Active", button.Text);
             Assert.True(seen.Count >= 2, "each scan refills the blocks");
             var last = Ui.Field<short[]>(f, "fbuffer0");
+            Assert.Equal(3000, last.Length);
             AssertFilled(last, 0, 200);
             AssertFilled(last, 200, 200);
+        }
+    }
+
+    [Fact]
+    public void PreTriggerAtTheLowestRateScansUntilExit()
+    {
+        using (var f = Ui.Start<Pre_trigger.Form1>())
+        {
+            var rate = Ui.Find<NumericUpDown>(f, "nudSamplingRate0");
+            rate.Value = rate.Minimum;
+            Assert.Empty(Ui.Boxes(() => Ui.Click(f, "btnActive"), tick => { if (tick == 10) Ui.Click(f, "btnExit"); }));
+            Assert.True(f.IsDisposed);
+            AssertFilled(Ui.Field<short[]>(f, "fbuffer0"), 0, 200);
         }
     }
 

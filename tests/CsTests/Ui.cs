@@ -1,5 +1,6 @@
 using System;
 using System.Collections.Generic;
+using System.Drawing;
 using System.Linq;
 using System.Reflection;
 using System.Windows.Forms;
@@ -16,6 +17,17 @@ static class Ui
 
     public static T Field<T>(object o, string name) =>
         (T)o.GetType().GetField(name, BindingFlags.Instance | BindingFlags.NonPublic | BindingFlags.Public).GetValue(o);
+
+    /// <summary>How many pixel columns of the box, as the screen shows it, hold the colour.</summary>
+    public static int ColumnsWith(Control box, Color color)
+    {
+        var r = box.RectangleToScreen(box.ClientRectangle);
+        using (var shot = new Bitmap(r.Width, r.Height))
+        {
+            using (var g = Graphics.FromImage(shot)) g.CopyFromScreen(r.Location, Point.Empty, r.Size);
+            return Enumerable.Range(0, r.Width).Count(x => Enumerable.Range(0, r.Height).Any(y => shot.GetPixel(x, y).ToArgb() == color.ToArgb()));
+        }
+    }
 
     public static F Start<F>() where F : Form, new()
     {

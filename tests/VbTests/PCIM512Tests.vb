@@ -1,5 +1,7 @@
 ''' <summary>The PCI-M512 parts: 008, 009, 012 and 020.</summary>
 Public Class PCIM512Tests
+    Declare Function PCIM512_ReadBoardStatus Lib "pcim512.dll" (ByVal dwBoardNo As Integer) As Integer
+
     <Fact>
     Public Sub DIO2BoardWritesEachBoardsOutputsAndReadsThemBack()
         Using f = Start(Of DIO_2_Board.Form1)()
@@ -8,6 +10,9 @@ Public Class PCIM512Tests
             Assert.Empty(Boxes(Sub() Click(f, "btnActive")))
             Assert.Equal("a5c3", Find(Of Label)(f, "lblDigitalIn1").Text)
             Assert.Equal("f0f", Find(Of Label)(f, "lblDigitalIn2").Text)
+            Find(Of TextBox)(f, "tbxDigitalOut1").Text = ""
+            Assert.Single(Boxes(Sub() Click(f, "btnActive")))
+            Assert.Equal("a5c3", Find(Of Label)(f, "lblDigitalIn1").Text)
         End Using
     End Sub
 
@@ -38,6 +43,11 @@ Public Class PCIM512Tests
                 Click(f, "btnRead")
                 Assert.Equal(expected(mode - 1), Find(Of Label)(f, "lblSRAMRead").Text)
             Next
+            Find(Of TextBox)(f, "tbxSRAMWrite").Text = "a5b6c7g8"
+            Assert.Single(Boxes(Sub() Click(f, "btnWrite")))
+            Assert.Equal(0, PCIM512_ReadBoardStatus(1))
+            Click(f, "btnRead")
+            Assert.Equal("a5b6c7d8", Find(Of Label)(f, "lblSRAMRead").Text)
         End Using
     End Sub
 
@@ -56,6 +66,9 @@ Public Class PCIM512Tests
                                End Sub))
             Assert.Equal("abcd", Find(Of Label)(f, "lblSRAMRead1").Text)
             Assert.Equal("87654321", Find(Of Label)(f, "lblSRAMRead2").Text)
+            Find(Of TextBox)(f, "tbxSRAMWrite1").Text = "123456789"
+            Assert.Single(Boxes(Sub() Click(f, "btnWriteSRAM")))
+            Assert.Equal(0, PCIM512_ReadBoardStatus(1))
         End Using
     End Sub
 End Class

@@ -78,10 +78,12 @@ Public Class PISODA2Tests
     Public Sub AnalogOutputShowsTheChosenBoardAndDrivesItsChannels()
         Using f = Start(Of Analog_output.Form1)()
             Assert.True(Find(Of RadioButton)(f, "rdbCH1_UP").Checked And Find(Of RadioButton)(f, "rdbCH1_OutputmA").Enabled)
+            Find(Of RadioButton)(f, "rdbCH1_OutputmA").Checked = True
             Find(Of NumericUpDown)(f, "nudActiveBoard").Value = 1
             Click(f, "btnRefresh")
             Assert.True(Find(Of RadioButton)(f, "rdbCH1_BP").Checked And Find(Of RadioButton)(f, "rdbCH2_4_20mA").Checked)
             Assert.False(Find(Of RadioButton)(f, "rdbCH1_OutputmA").Enabled)
+            Assert.True(Find(Of RadioButton)(f, "rdbCH1_OutputV").Checked)
             Find(Of TextBox)(f, "tbxCH1_Output").Text = "-2.5"
             Find(Of TextBox)(f, "tbxCH2_Output").Text = "5"
             Dim lines = Outputs(Sub() Assert.Empty(Boxes(Sub()

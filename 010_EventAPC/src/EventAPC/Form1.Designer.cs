@@ -208,6 +208,7 @@ namespace EventAPC
             this.Name = "Form1";
             this.Text = "PISO-730(A) EventAPC";
             this.Load += new System.EventHandler(this.Form1_Load);
+            this.FormClosed += new System.Windows.Forms.FormClosedEventHandler(this.Form1_FormClosed);
             this.ResumeLayout(false);
             this.PerformLayout();
 

@@ -56,6 +56,7 @@ namespace EventAPC
             {
                 MessageBox.Show("Driver initialize error!!!");
                 this.Close();
+                return;
             }
             if (PISODIO.SearchCard(out wTotalBoards_PISO_730, 0x800840) == 0)
             {
@@ -104,6 +105,7 @@ namespace EventAPC
                 {
                     MessageBox.Show("Get Config-Address-Space Error !!");
                     this.Close();
+                    return;
                 }
 
                 //Enable all DI/DO
@@ -153,8 +155,12 @@ namespace EventAPC
 
         private void btnExit_Click(object sender, EventArgs e)
         {
-            PISODIO.DriverClose();
             this.Close();
+        }
+
+        private void Form1_FormClosed(object sender, FormClosedEventArgs e)
+        {
+            PISODIO.DriverClose();
         }
 
         private void cbxActiveBoard_SelectedIndexChanged(object sender, EventArgs e)

@@ -35,6 +35,8 @@ Public Class Form1
             wStatus = PISODIO_GetConfigAddressSpace(ActiveBoard, wBaseAddr, wIrq, wSubVendor, wSubDevice, wSubAux, wSlotBus, wSlotDevice)
             If wStatus <> 0 Then
                 MessageBox.Show("Get Config-Address-Space Error !!")
+                Timer1.Stop()
+                btnActive.Text = "Active"
                 Exit Sub
             End If
 
@@ -81,8 +83,11 @@ Public Class Form1
     End Sub
 
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
-        PISODIO_DriverClose()
         Me.Close()
+    End Sub
+
+    Private Sub Form1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        PISODIO_DriverClose()
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
@@ -94,6 +99,7 @@ Public Class Form1
         If wInitialCode <> 0 Then
             MessageBox.Show("Driver initialize error!!!")
             Me.Close()
+            Exit Sub
         End If
 
         '****************************************************

@@ -11,6 +11,7 @@ Public Class Form1
         If (PCIM512.PCIM512_DriverInit() <> 0) Then
             MessageBox.Show("PCI-M512 INITIAL ERROR!!", "ERROR")
             Me.Close()
+            Exit Sub
         End If
 
         ' Detect the number of installed PCI-M512 controller boards
@@ -43,7 +44,13 @@ Public Class Form1
         dwOffset = CType(nudOffset1.Value, Integer)
         ' Takes up to eight hex digits. a5a5a5a5 parses to a negative Int32 with the same bit
         ' pattern.
-        dwData = System.Convert.ToInt32(tbxSRAMWrite1.Text, 16)
+        Try
+            dwData = System.Convert.ToInt32(tbxSRAMWrite1.Text, 16)
+        Catch
+            MessageBox.Show("Please enter 1 to 8 hex digits for Board " & dwBoardNo.ToString)
+            dwRet = PCIM512.PCIM512_CloseBoard(dwBoardNo)
+            Exit Sub
+        End Try
 
         Select Case dwMode
             Case 1
@@ -58,6 +65,9 @@ Public Class Form1
                 ' passes unchanged.
                 dwRet = PCIM512.PCIM512_WriteSramDword(dwBoardNo, dwOffset, CType(dwData And &HFFFFFFFF, Integer))
         End Select
+        If (dwRet <> 0) Then
+            MessageBox.Show("Write SRAM error on Board " & dwBoardNo.ToString)
+        End If
 
         ' Each click closes the board again, so the next click reopens it.
         dwRet = PCIM512.PCIM512_CloseBoard(dwBoardNo)
@@ -74,7 +84,13 @@ Public Class Form1
 
         dwMode = CType(nudMode2.Value, Integer)
         dwOffset = CType(nudOffset2.Value, Integer)
-        dwData = System.Convert.ToInt32(tbxSRAMWrite2.Text, 16)
+        Try
+            dwData = System.Convert.ToInt32(tbxSRAMWrite2.Text, 16)
+        Catch
+            MessageBox.Show("Please enter 1 to 8 hex digits for Board " & dwBoardNo.ToString)
+            dwRet = PCIM512.PCIM512_CloseBoard(dwBoardNo)
+            Exit Sub
+        End Try
 
         Select Case dwMode
             Case 1
@@ -84,6 +100,9 @@ Public Class Form1
             Case 3
                 dwRet = PCIM512.PCIM512_WriteSramDword(dwBoardNo, dwOffset, CType(dwData And &HFFFFFFFF, Integer))
         End Select
+        If (dwRet <> 0) Then
+            MessageBox.Show("Write SRAM error on Board " & dwBoardNo.ToString)
+        End If
 
         dwRet = PCIM512.PCIM512_CloseBoard(dwBoardNo)
     End Sub
@@ -118,6 +137,10 @@ Public Class Form1
                 dwRet = PCIM512.PCIM512_ReadSramDword(dwBoardNo, dwOffset, DataDword)
                 lblSRAMRead1.Text = System.Convert.ToString(DataDword, 16)
         End Select
+        If (dwRet <> 0) Then
+            lblSRAMRead1.Text = ""
+            MessageBox.Show("Read SRAM error on Board " & dwBoardNo.ToString)
+        End If
 
         dwRet = PCIM512.PCIM512_CloseBoard(dwBoardNo)
 
@@ -143,6 +166,10 @@ Public Class Form1
                 dwRet = PCIM512.PCIM512_ReadSramDword(dwBoardNo, dwOffset, DataDword)
                 lblSRAMRead2.Text = System.Convert.ToString(DataDword, 16)
         End Select
+        If (dwRet <> 0) Then
+            lblSRAMRead2.Text = ""
+            MessageBox.Show("Read SRAM error on Board " & dwBoardNo.ToString)
+        End If
 
         dwRet = PCIM512.PCIM512_CloseBoard(dwBoardNo)
     End Sub
