@@ -91,8 +91,8 @@ namespace ADsPolling
     		    // example, index 0 on an L card gives 10 / 2 * 1 = 5 V, and index 8 gives 5 / 2 *
     		    // 2 = 5 V. The plot spans the same doubled range, from the lower label to the
     		    // upper one with 0 V in the middle.
-    		    lblBoard0VUp.Text = ((InputRangeTable[cbxCardType0.SelectedIndex / 2][cbxInputRange0.SelectedIndex] / 2) * (1 << (int)(cbxInputRange0.SelectedIndex / 8))).ToString() + " V";
-    		    lblBoard0VDown.Text = ((InputRangeTable[cbxCardType0.SelectedIndex / 2][cbxInputRange0.SelectedIndex] / 2) * (1 << (int)(cbxInputRange0.SelectedIndex / 8)) * (-1)).ToString() + " V";
+    		    lblBoard0VUp.Text = ((InputRangeTable[cbxCardType0.SelectedIndex / 2][cbxInputRange0.SelectedIndex] / 2) * (1 << (cbxInputRange0.SelectedIndex / 8))).ToString() + " V";
+    		    lblBoard0VDown.Text = ((InputRangeTable[cbxCardType0.SelectedIndex / 2][cbxInputRange0.SelectedIndex] / 2) * (1 << (cbxInputRange0.SelectedIndex / 8)) * (-1)).ToString() + " V";
 
     		    // The range index goes in the low bits and H cards add 16. For example, PCI-1800H
     		    // with range 5 gives 5 + 16 = 21.
@@ -101,7 +101,7 @@ namespace ADsPolling
     		    RetValue = P180X.DelayUs(23);
 
     		    RetValue = P180X.AdsPolling(fbuffer0, (short)(nudSamplingAmount.Value));
-    		    PictureBox_DrawLines(pbxShow0, Pens.Blue, fbuffer0, 0, (int)nudSamplingAmount.Value, InputRangeTable[cbxCardType0.SelectedIndex / 2][cbxInputRange0.SelectedIndex] * (1 << (int)(cbxInputRange0.SelectedIndex / 8)));
+    		    PictureBox_DrawLines(pbxShow0, Pens.Blue, fbuffer0, 0, (int)nudSamplingAmount.Value, InputRangeTable[cbxCardType0.SelectedIndex / 2][cbxInputRange0.SelectedIndex] * (1 << (cbxInputRange0.SelectedIndex / 8)));
     	    }
 
     	    if (ckbBoardEnable1.Checked)
@@ -112,14 +112,14 @@ namespace ADsPolling
     			    MessageBox.Show("Can't active" + nudActiveBoard1.Value.ToString());
     			    return;
     		    }
-    		    lblBoard1VUp.Text = ((InputRangeTable[cbxCardType1.SelectedIndex / 2][cbxInputRange1.SelectedIndex] / 2) * (1 << (int)(cbxInputRange1.SelectedIndex / 8))).ToString() + " V";
-    		    lblBoard1VDown.Text = ((InputRangeTable[cbxCardType1.SelectedIndex / 2][cbxInputRange1.SelectedIndex] / 2) * (1 << (int)(cbxInputRange1.SelectedIndex / 8)) * (-1)).ToString() + " V";
+    		    lblBoard1VUp.Text = ((InputRangeTable[cbxCardType1.SelectedIndex / 2][cbxInputRange1.SelectedIndex] / 2) * (1 << (cbxInputRange1.SelectedIndex / 8))).ToString() + " V";
+    		    lblBoard1VDown.Text = ((InputRangeTable[cbxCardType1.SelectedIndex / 2][cbxInputRange1.SelectedIndex] / 2) * (1 << (cbxInputRange1.SelectedIndex / 8)) * (-1)).ToString() + " V";
 
     		    config = (short)(cbxInputRange1.SelectedIndex + ((cbxCardType1.SelectedIndex / 2) * 16));
     		    RetValue = P180X.SetChannelConfig(channel, config);
     		    RetValue = P180X.DelayUs(23);
     		    RetValue = P180X.AdsPolling(fbuffer1,(short)(nudSamplingAmount.Value));
-    		    PictureBox_DrawLines(pbxShow1, Pens.Red, fbuffer1, 0, (int)nudSamplingAmount.Value, InputRangeTable[cbxCardType1.SelectedIndex / 2][cbxInputRange1.SelectedIndex] * (1 << (int)(cbxInputRange1.SelectedIndex / 8)));
+    		    PictureBox_DrawLines(pbxShow1, Pens.Red, fbuffer1, 0, (int)nudSamplingAmount.Value, InputRangeTable[cbxCardType1.SelectedIndex / 2][cbxInputRange1.SelectedIndex] * (1 << (cbxInputRange1.SelectedIndex / 8)));
     	    }
         }
         /// <summary>
@@ -214,7 +214,7 @@ namespace ADsPolling
             g.DrawLine(Pens.Black, Org.X, Org.Y, Dst.X, Dst.Y);
 
             // For example, width 536 and 200 samples give 2.68 px per sample.
-            double Xinterval = ((double)Table.Width) / ((double)DataNum);
+            double Xinterval = (double)Table.Width / DataNum;
             // Vrange fills the full picture height and 0 V sits mid-height. For example,
             // height 170 and Vrange 10 give 17 px per volt, so +5 V lands at y = 0.
             double Ymultiple = Table.Height / Vrange;
