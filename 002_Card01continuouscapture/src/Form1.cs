@@ -42,8 +42,8 @@ namespace Card_0_1_continuous_capture
         short SamplingAmount1;                  //設定AD轉換取樣次數/通道
         short Status0;                          //取樣狀態
         short Status1;                          //取樣狀態
-        int P1;                                 //已取樣次數
-        int P2;                                 //剩餘次數
+        int Taken;                              //已取樣次數
+        int Remaining;                          //剩餘次數
 
         /// <summary>
         /// Row = card type index / 2 (0 for types 0–1, 1 for types 2–3). Column = input range index
@@ -404,12 +404,12 @@ namespace Card_0_1_continuous_capture
             }
             // 在邊緣依板卡寫上增益標示 
             //輸出範圍電壓資訊 ： outputs voltage range
-            lblBoardVUp0.Text = (Convert.ToDouble(InputRangeTable[cbxCardType0.SelectedIndex / 2][cbxInputRange0.SelectedIndex]) / 2 * Convert.ToDouble(1 << (cbxInputRange0.SelectedIndex / 8))).ToString() + " V";
+            lblBoardVUp0.Text = (InputRangeTable[cbxCardType0.SelectedIndex / 2][cbxInputRange0.SelectedIndex] / 2 * (1 << (cbxInputRange0.SelectedIndex / 8))).ToString() + " V";
             // Range indexes 0–7 are bipolar, so the bottom edge is the negative of the top.
             // Indexes 8–11 start at 0 V.
             if (cbxInputRange0.SelectedIndex < 8)    //is bipolar 
             {
-                lblBoardVDown0.Text = (Convert.ToDouble(InputRangeTable[cbxCardType0.SelectedIndex / 2][cbxInputRange0.SelectedIndex]) / 2 * Convert.ToDouble(1 << (cbxInputRange0.SelectedIndex / 8)) * -1).ToString() + " V";
+                lblBoardVDown0.Text = (InputRangeTable[cbxCardType0.SelectedIndex / 2][cbxInputRange0.SelectedIndex] / 2 * (1 << (cbxInputRange0.SelectedIndex / 8)) * -1).ToString() + " V";
                 lblVcenter0.Text = "0V";
             }
             else  // is single
@@ -437,10 +437,10 @@ namespace Card_0_1_continuous_capture
             }
             // 在邊緣依板卡寫上增益標示 
             //輸出範圍電壓資訊 ： outputs voltage range
-            lblBoardVUp1.Text = (Convert.ToDouble(InputRangeTable[cbxCardType1.SelectedIndex / 2][cbxInputRange1.SelectedIndex]) / 2 * Convert.ToDouble(1 << (cbxInputRange1.SelectedIndex / 8))).ToString() + " V";
+            lblBoardVUp1.Text = (InputRangeTable[cbxCardType1.SelectedIndex / 2][cbxInputRange1.SelectedIndex] / 2 * (1 << (cbxInputRange1.SelectedIndex / 8))).ToString() + " V";
             if (cbxInputRange1.SelectedIndex < 8)    //is bipolar 
             {
-                lblBoardVDown1.Text = (Convert.ToDouble(InputRangeTable[cbxCardType1.SelectedIndex / 2][cbxInputRange1.SelectedIndex]) / 2 * Convert.ToDouble(1 << (cbxInputRange1.SelectedIndex / 8)) * -1).ToString() + " V";
+                lblBoardVDown1.Text = (InputRangeTable[cbxCardType1.SelectedIndex / 2][cbxInputRange1.SelectedIndex] / 2 * (1 << (cbxInputRange1.SelectedIndex / 8)) * -1).ToString() + " V";
                 lblVcenter1.Text = "0V";
             }
             else  // is single
@@ -465,7 +465,7 @@ namespace Card_0_1_continuous_capture
             {
                 // Only the second buffer of each pair (fbuffer1, fbuffer3) is drawn. The first is
                 // only filled.
-                RetValue = p180x_Ns.P180X.Card0_ReadStatus(fbuffer0, fbuffer1, out P1, out P2, out Status0);
+                RetValue = p180x_Ns.P180X.Card0_ReadStatus(fbuffer0, fbuffer1, out Taken, out Remaining, out Status0);
                 if (RetValue == 0)
                 {
                     using (Graphics g0 = pbxShow0.CreateGraphics()) g0.Clear(pbxShow0.BackColor);         //清除畫面 
@@ -498,7 +498,7 @@ namespace Card_0_1_continuous_capture
                     MessageBox.Show("The Return Error Code = " + Status0.ToString());
                 }
 
-                RetValue = p180x_Ns.P180X.Card1_ReadStatus(fbuffer2, fbuffer3, out P1, out P2, out Status1);
+                RetValue = p180x_Ns.P180X.Card1_ReadStatus(fbuffer2, fbuffer3, out Taken, out Remaining, out Status1);
                 if (RetValue == 0)
                 {
                     using (Graphics g1 = pbxShow1.CreateGraphics()) g1.Clear(pbxShow1.BackColor);         //清除畫面 
