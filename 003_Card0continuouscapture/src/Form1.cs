@@ -55,7 +55,7 @@ namespace Card_0_continuous_capture
 		private short SamplingAmount;
 		private Pen[] ChannelColor = new Pen[32];
 		private short Status;
-		private int P1, P2;
+		private int Taken, Remaining;
 
 		private void Form1_Load(System.Object sender, System.EventArgs e)
 		{
@@ -224,7 +224,7 @@ namespace Card_0_continuous_capture
 		private void btnActive_Click(System.Object sender, System.EventArgs e)
 		{
 			int i;
-			int ayyStartNum;
+			int arrayStartNum;
 
 			// The button text is the run flag. A second click sets it back to "Active" and
 			// returns, and the loop below sees that after its next DoEvents.
@@ -285,18 +285,18 @@ namespace Card_0_continuous_capture
 
 			do {
 				 //5.Check AD FIFO full Flag
-				RetValue = P180X.Card0_ReadStatus(fbuffer0, fbuffer1, out P1, out P2, out Status);
+				RetValue = P180X.Card0_ReadStatus(fbuffer0, fbuffer1, out Taken, out Remaining, out Status);
 				if (RetValue == 0) {
 					//6.Clear pic box
 					using (Graphics g = pbxShow.CreateGraphics()) g.Clear(pbxShow.BackColor);
 
-					ayyStartNum = 0;
+					arrayStartNum = 0;
 					//7.Draw channel indivadual(Read Array Data for PictureBox) 
 					for (i = 0; i <= 31; i++) {
 						if (ChannelStatus[i] == 1) {
 							//Draw Ch0 Data 
-							PictureBox_DrawLines(pbxShow, ChannelColor[i], fbuffer1, SamplingAmount * ayyStartNum, SamplingAmount);
-							ayyStartNum += 1;
+							PictureBox_DrawLines(pbxShow, ChannelColor[i], fbuffer1, SamplingAmount * arrayStartNum, SamplingAmount);
+							arrayStartNum += 1;
 						}
 					}
 					// Lets the Stop or Exit click run, which ends the loop. Exit has closed the
