@@ -182,20 +182,20 @@ Public Class Form1
     End Sub
 
     Private Sub btnB1CH1_Output_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnB1CH1_Output.Click
-        Dim Channel, Voltage As Byte
+        Dim Channel, OutputType As Byte
 
         ' The third driver argument is 0 for a voltage output and 1 for a current output.
         If (rdbB1CH1_OutputV.Checked = True) Then
-            Voltage = 0
+            OutputType = 0
         Else
-            Voltage = 1
+            OutputType = 1
         End If
 
         Channel = 1
         Board = 0
         ' Val reads leading digits with a period as the decimal mark, whatever the culture. So
         ' "4.5V" sends 4.5, and empty or non-numeric text sends 0.
-        ret = PISODA_DA(Board, Channel, Voltage, Val(txbB1CH1_Output.Text))
+        ret = PISODA_DA(Board, Channel, OutputType, Val(txbB1CH1_Output.Text))
         If (ret <> 0) Then
             MsgBox("Error Code:" & ret, MsgBoxStyle.Critical, "PISODA_DA( )")
         End If
@@ -203,17 +203,17 @@ Public Class Form1
     End Sub
 
     Private Sub btnB1CH2_Output_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnB1CH2_Output.Click
-        Dim Channel, Voltage As Byte
+        Dim Channel, OutputType As Byte
 
         If (rdbB1CH2_OutputV.Checked = True) Then
-            Voltage = 0
+            OutputType = 0
         Else
-            Voltage = 1
+            OutputType = 1
         End If
 
         Channel = 2
         Board = 0
-        ret = PISODA_DA(Board, Channel, Voltage, Val(txbB1CH2_Output.Text))
+        ret = PISODA_DA(Board, Channel, OutputType, Val(txbB1CH2_Output.Text))
         If (ret <> 0) Then
             MsgBox("Error Code:" & ret, MsgBoxStyle.Critical, "PISODA_DA( )")
         End If
@@ -221,17 +221,17 @@ Public Class Form1
     End Sub
 
     Private Sub btnB2CH1_Output_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnB2CH1_Output.Click
-        Dim Channel, Voltage As Byte
+        Dim Channel, OutputType As Byte
 
         If (rdbB2CH1_OutputV.Checked = True) Then
-            Voltage = 0
+            OutputType = 0
         Else
-            Voltage = 1
+            OutputType = 1
         End If
 
         Channel = 1
         Board = 1
-        ret = PISODA_DA(Board, Channel, Voltage, Val(txbB2CH1_Output.Text))
+        ret = PISODA_DA(Board, Channel, OutputType, Val(txbB2CH1_Output.Text))
         If (ret <> 0) Then
             MsgBox("Error Code:" & ret, MsgBoxStyle.Critical, "PISODA_DA( )")
         End If
@@ -239,17 +239,17 @@ Public Class Form1
     End Sub
 
     Private Sub btnB2CH2_Output_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnB2CH2_Output.Click
-        Dim Channel, Voltage As Byte
+        Dim Channel, OutputType As Byte
 
         If (rdbB2CH2_OutputV.Checked = True) Then
-            Voltage = 0
+            OutputType = 0
         Else
-            Voltage = 1
+            OutputType = 1
         End If
 
         Channel = 2
         Board = 1
-        ret = PISODA_DA(Board, Channel, Voltage, Val(txbB2CH2_Output.Text))
+        ret = PISODA_DA(Board, Channel, OutputType, Val(txbB2CH2_Output.Text))
         If (ret <> 0) Then
             MsgBox("Error Code:" & ret, MsgBoxStyle.Critical, "PISODA_DA( )")
         End If
