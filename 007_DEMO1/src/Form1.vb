@@ -1,7 +1,7 @@
 Public Class Form1
 
-    Dim mpbi() As PictureBox
-    Dim mcbo() As CheckBox
+    Dim DILamps() As PictureBox
+    Dim DOBoxes() As CheckBox
 
     Dim wBaseAddr As Int32
     Dim wIrq As Int16
@@ -12,7 +12,6 @@ Public Class Form1
     Dim wSlotDevice As Int16
     Dim wTotalBoards As Int16
     Dim wInitialCode As Int16
-    Dim Ra As Int16
     Dim timer1busy As Boolean = False
     Private Sub btnActive_Click(sender As Object, e As EventArgs) Handles btnActive.Click
         Dim i, wRetCode As Int16
@@ -33,7 +32,7 @@ Public Class Form1
             ' The outputs are enabled only after the base address has been read, so DOCLICK never
             ' writes before that.
             For i = 1 To 8
-                mcbo(i).Enabled = True
+                DOBoxes(i).Enabled = True
             Next
             btnActive.Text = "Stop"
             timer1busy = False
@@ -49,7 +48,7 @@ Public Class Form1
         Timer1.Stop()
         btnExit.Enabled = True
         For i = 1 To 8
-            mcbo(i).Enabled = False
+            DOBoxes(i).Enabled = False
         Next
     End Sub
 
@@ -63,19 +62,19 @@ Public Class Form1
         PISODIO_DriverClose()
     End Sub
 
-    Private Sub From1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         wInitialCode = PISODIO.PISODIO_DriverInit()
 
-        mpbi = CType(getControlArray(Me, "DI", ""), PictureBox())
-        mcbo = CType(getControlArray(Me, "DO", ""), CheckBox())
+        DILamps = CType(getControlArray(Me, "DI", ""), PictureBox())
+        DOBoxes = CType(getControlArray(Me, "DO", ""), CheckBox())
         Dim i As Integer
 
         ' The loops use indices 1 to 8, so both arrays must hold those controls at those indices.
         For i = 1 To 8
-            mpbi(i).Image = pbGray.Image
-            mcbo(i).Enabled = False
-            AddHandler mcbo(i).Click, AddressOf DOCLICK
+            DILamps(i).Image = pbGray.Image
+            DOBoxes(i).Enabled = False
+            AddHandler DOBoxes(i).Click, AddressOf DOCLICK
         Next
 
         'Initialize PISODIO Driver when IntializeDriver() has called
@@ -103,7 +102,7 @@ Public Class Form1
         Dim i As Integer
         For i = 1 To 8
             ' Checkbox i drives bit i-1, so checking DO1 and DO3 gives 1 Or 4 = 5.
-            If (mcbo(i).Checked) Then wDoValue = wDoValue Or ((2 ^ (i - 1)))
+            If (DOBoxes(i).Checked) Then wDoValue = wDoValue Or ((2 ^ (i - 1)))
         Next
         'Write value to digital output
         wDoValue = (wDoValue And &HFF)
@@ -121,9 +120,9 @@ Public Class Form1
         For i = 1 To 8
             ' Lamp i shows bit i-1, so an input of &H81 lights lamps 1 and 8.
             If (wValue And (2 ^ (i - 1))) <> 0 Then
-                mpbi(i).Image = pbRed.Image
+                DILamps(i).Image = pbRed.Image
             Else
-                mpbi(i).Image = pbGray.Image
+                DILamps(i).Image = pbGray.Image
             End If
         Next
         timer1busy = False
