@@ -1,6 +1,3 @@
-Imports PCIM512_Import
-
-
 Public Partial Class Form1
 	Private DiValue1 As Integer
 	Private DiValue2 As Integer
