@@ -41,7 +41,7 @@ namespace EventAPC
         /// Holding the delegate in a field keeps it reachable for as long as the form lives, since
         /// RegisterApcFunc receives this instance.
         /// </summary>
-        EventAPC2.dele FuncAddress;
+        EventAPC2.ApcCallback FuncAddress;
 
         public Form1()
         {
@@ -50,7 +50,7 @@ namespace EventAPC
 
         private void Form1_Load(object sender, EventArgs e)
         {
-            FuncAddress = new EventAPC_Ns.EventAPC2.dele(this.MyApcFunction);
+            FuncAddress = new EventAPC_Ns.EventAPC2.ApcCallback(this.MyApcFunction);
             wInitialCode = PISODIO.DriverInit();
             if (wInitialCode != 0)
             {
@@ -88,7 +88,7 @@ namespace EventAPC
         private void btnActive_Click(object sender, EventArgs e)
         {
             UInt16 wRetVal;
-            UInt16 wIsrStatus ;
+            UInt16 wInterruptSource ;
 
             // The button caption is the on/off state, so changing the "Active" text breaks this
             // toggle.
@@ -123,8 +123,8 @@ namespace EventAPC
                     lxbShow.Items.Add(" Register APC OK!!!") ;
 
                 //Event API
-                wIsrStatus = 0;
-                wRetVal = PISODIO.IntInstall(ActiveBoard, out hEvent, wIsrStatus, 1);
+                wInterruptSource = 0;
+                wRetVal = PISODIO.IntInstall(ActiveBoard, out hEvent, wInterruptSource, 1);
                 if (wRetVal != 0)
                     lxbShow.Items.Add("Interrupt Install Error!!");
                 else

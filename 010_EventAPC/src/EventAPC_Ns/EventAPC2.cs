@@ -9,10 +9,10 @@ namespace EventAPC_Ns
     /// </summary>
     public class EventAPC2
     {
-        public delegate void dele(int Param);
+        public delegate void ApcCallback(int Param);
 
         [DllImport("EventAPC2.dll", EntryPoint = "RegisterApcFunc")]
-        public static extern int RegisterApcFunc(out UInt32 hEvent, dele FuncAddr, int Param);
+        public static extern int RegisterApcFunc(out UInt32 hEvent, ApcCallback FuncAddr, int Param);
 
         [DllImport("EventAPC2.dll", EntryPoint = "RemoveApcFunc")]
         public static extern int RemoveApcFunc(out UInt32 hEvent);

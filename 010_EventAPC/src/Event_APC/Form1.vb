@@ -20,7 +20,7 @@ Public Class Form1
     '********************************************************
     '**   wApcCount is for calculate the apc function called time.              **
     '********************************************************
-    Dim FuncAddress As dele1
+    Dim FuncAddress As ApcCallback
 
     Private Sub btnActive_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnActive.Click
         If btnActive.Text = "Active" Then
@@ -31,7 +31,7 @@ Public Class Form1
             wApcCount = 0
             Timer1.Start()
 
-            Dim wStatus As Short, interrupt As Short
+            Dim wStatus As Short, wInterruptSource As Short
             wStatus = PISODIO_GetConfigAddressSpace(ActiveBoard, wBaseAddr, wIrq, wSubVendor, wSubDevice, wSubAux, wSlotBus, wSlotDevice)
             If wStatus <> 0 Then
                 MessageBox.Show("Get Config-Address-Space Error !!")
@@ -51,8 +51,8 @@ Public Class Form1
                 lxbShow.Items.Add(" Register APC OK!!!")
             End If
 
-            interrupt = 0
-            wStatus = PISODIO_IntInstall(ActiveBoard, hEvent, interrupt, 1)
+            wInterruptSource = 0
+            wStatus = PISODIO_IntInstall(ActiveBoard, hEvent, wInterruptSource, 1)
             If wStatus <> 0 Then
                 lxbShow.Items.Add("Interrupt Install Error!!")
             Else
@@ -71,8 +71,7 @@ Public Class Form1
             ' were given.
             Timer1.Stop()
             btnInterrupt.Enabled = False
-            Dim i As Integer
-            i = PISODIO_IntRemove()
+            PISODIO_IntRemove()
             lxbShow.Items.Add("Remove Interrupt!!")
             RemoveApcFunc(hEvent)
             lxbShow.Items.Add("Remove APC!!")
@@ -94,7 +93,7 @@ Public Class Form1
         Dim i As Integer, wStatus As Short
         ' Kept in a form field so the delegate stays referenced for as long as native code may
         ' call it; a local would be eligible for garbage collection while still registered.
-        FuncAddress = New dele1(AddressOf MyApcFunction)
+        FuncAddress = New ApcCallback(AddressOf MyApcFunction)
         wInitialCode = PISODIO_DriverInit()
         If wInitialCode <> 0 Then
             MessageBox.Show("Driver initialize error!!!")
