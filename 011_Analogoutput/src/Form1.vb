@@ -104,33 +104,33 @@ Public Class Form1
     End Sub
 
     Private Sub btnCH1_Output_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCH1_Output.Click
-        Dim Channel As Byte, Gain As Byte
+        Dim Channel As Byte, OutputType As Byte
 
         If rdbCH1_OutputV.Checked Then
-            ' Gain 0 selects volts and 1 selects mA.
-            Gain = 0
+            ' OutputType 0 selects volts and 1 selects mA.
+            OutputType = 0
         Else
-            Gain = 1
+            OutputType = 1
         End If
         Channel = 1
         ' Val reads leading digits with "." as the decimal mark, so "4.5V" sends 4.5 and "abc"
         ' sends 0.
-        ret = PISODA_DA(Board, Channel, Gain, Val(tbxCH1_Output.Text))
+        ret = PISODA_DA(Board, Channel, OutputType, Val(tbxCH1_Output.Text))
         If ret <> 0 Then
             MsgBox("Error Code:" & ret, MsgBoxStyle.Critical, "PISODA_DA( )")
         End If
     End Sub
 
     Private Sub btnCH2_Output_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCH2_Output.Click
-        Dim Channel As Byte, Gain As Byte
+        Dim Channel As Byte, OutputType As Byte
 
         If rdbCH2_OutputV.Checked Then
-            Gain = 0
+            OutputType = 0
         Else
-            Gain = 1
+            OutputType = 1
         End If
         Channel = 2
-        ret = PISODA_DA(Board, Channel, Gain, Val(tbxCH2_Output.Text))
+        ret = PISODA_DA(Board, Channel, OutputType, Val(tbxCH2_Output.Text))
         If ret <> 0 Then
             MsgBox("Error Code:" & ret, MsgBoxStyle.Critical, "PISODA_DA( )")
         End If
