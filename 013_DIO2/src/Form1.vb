@@ -10,24 +10,23 @@ Public Class Form1
     Dim ActiveBoard As Short
     Dim wInitialCode As Short
     Dim i As Short
-    Dim mpbi() As PictureBox
-    Dim mcbo() As System.Windows.Forms.CheckBox
+    Dim DILamps() As PictureBox
+    Dim DOBoxes() As System.Windows.Forms.CheckBox
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        mpbi = ControlArrayUtils.getControlArray(Me, "DI", "")
-        mcbo = ControlArrayUtils.getControlArray(Me, "DO", "")
+        DILamps = ControlArrayUtils.getControlArray(Me, "DI", "")
+        DOBoxes = ControlArrayUtils.getControlArray(Me, "DO", "")
 
         For i = 1 To 32
-            mpbi(i).Image = pbGray.Image
-            mcbo(i).Enabled = False
-            AddHandler mcbo(i).Click, AddressOf DOCLICK
+            DILamps(i).Image = pbGray.Image
+            DOBoxes(i).Enabled = False
+            AddHandler DOBoxes(i).Click, AddressOf DOCLICK
         Next i
 
         wInitialCode = PISODIO.PISODIO_DriverInit()
         If (wInitialCode <> 0) Then
-            Dim a As Object
-            a = MsgBox("Driver initialize error!!!", , "PISODIO Card Error")
+            MsgBox("Driver initialize error!!!", , "PISODIO Card Error")
             Return
         Else
         End If
@@ -59,7 +58,7 @@ Public Class Form1
         Dim Lvalue As Long
 
         For j = 1 To 32
-            If (mcbo(j).Checked = True) Then
+            If (DOBoxes(j).Checked = True) Then
                 ' Lvalue is a Long so that DO32 (2^31) still fits as a positive value.
                 Lvalue = Lvalue Or Math.Pow(2, (j - 1))
             End If
@@ -89,10 +88,10 @@ Public Class Form1
             btnExit.Enabled = False
             cbxActiveBoard.Enabled = False
             For i = 1 To 32
-                mcbo(i).Enabled = True
+                DOBoxes(i).Enabled = True
                 ' Unchecked boxes match the all-low bytes written below, so the screen shows the
                 ' real output state.
-                mcbo(i).Checked = False
+                DOBoxes(i).Checked = False
             Next
             PISODIO.PISODIO_OutputByte(wBaseAddr, 1)  'Enable All Output Ports
             For i = 0 To 3
@@ -106,7 +105,7 @@ Public Class Form1
             cbxActiveBoard.Enabled = True
             Me.Timer1.Enabled = False
             For i = 1 To 32
-                mcbo(i).Enabled = False
+                DOBoxes(i).Enabled = False
             Next
         End If
     End Sub
@@ -126,9 +125,9 @@ Public Class Form1
             Lvalue = Not Lvalue
             For i2 = 1 To 8
                 If (Lvalue And (Math.Pow(2, (i2 - 1)))) Then
-                    mpbi(8 * i1 + i2).Image = pbRed.Image
+                    DILamps(8 * i1 + i2).Image = pbRed.Image
                 Else
-                    mpbi(8 * i1 + i2).Image = pbGray.Image
+                    DILamps(8 * i1 + i2).Image = pbGray.Image
                 End If
             Next i2
         Next i1
