@@ -97,7 +97,7 @@ namespace Function_A
 
             // This is the horizontal step per sample: 540 pixels over 500 samples is 1.08.
             ScalW = Table.Width / (double)DataNum;
-            ScalH = (Table.Height / (double)4095);
+            ScalH = Table.Height / 4095.0;
 
             pts1.X = 0;
             // Y is flipped so that 4095 is the top edge and 0 the bottom. In a 208-pixel box, 2048
@@ -263,21 +263,21 @@ namespace Function_A
                 ChannelStatus0[(cbxRedLine0.SelectedIndex - 1)] = 1;
                 config0[(cbxRedLine0.SelectedIndex - 1)] = selectInputRange0;
                 ChannelColor0[(cbxRedLine0.SelectedIndex - 1)] = Pens.Red;
-                ChScanNum0 = (byte)(ChScanNum0 + 1);
+                ChScanNum0++;
             }
             if (cbxBlueLine0.SelectedIndex > 0 && ChannelStatus0[(cbxBlueLine0.SelectedIndex - 1)] == 0)
             {
                 ChannelStatus0[(cbxBlueLine0.SelectedIndex - 1)] = 1;
                 config0[(cbxBlueLine0.SelectedIndex - 1)] = selectInputRange0;
                 ChannelColor0[(cbxBlueLine0.SelectedIndex - 1)] = Pens.Blue;
-                ChScanNum0 = (byte)(ChScanNum0 + 1);
+                ChScanNum0++;
             }
             if (cbxGreenLine0.SelectedIndex > 0 && ChannelStatus0[(cbxGreenLine0.SelectedIndex - 1)] == 0)
             {
                 ChannelStatus0[(cbxGreenLine0.SelectedIndex - 1)] = 1;
                 config0[(cbxGreenLine0.SelectedIndex - 1)] = selectInputRange0;
                 ChannelColor0[(cbxGreenLine0.SelectedIndex - 1)] = Pens.DarkGreen;
-                ChScanNum0 = (byte)(ChScanNum0 + 1);
+                ChScanNum0++;
             }
 
             Int16 selectInputRange1 = (Int16)(cbxInputRange1.SelectedIndex + ((cbxCardType1.SelectedIndex / 2) * 16));
@@ -286,21 +286,21 @@ namespace Function_A
                 ChannelStatus1[(cbxRedLine1.SelectedIndex - 1)] = 1;
                 config1[(cbxRedLine1.SelectedIndex - 1)] = selectInputRange1;
                 ChannelColor1[(cbxRedLine1.SelectedIndex - 1)] = Pens.Red;
-                ChScanNum1 = (byte)(ChScanNum1 + 1);
+                ChScanNum1++;
             }
             if (cbxBlueLine1.SelectedIndex > 0 && ChannelStatus1[(cbxBlueLine1.SelectedIndex - 1)] == 0)
             {
                 ChannelStatus1[(cbxBlueLine1.SelectedIndex - 1)] = 1;
                 config1[(cbxBlueLine1.SelectedIndex - 1)] = selectInputRange1;
                 ChannelColor1[(cbxBlueLine1.SelectedIndex - 1)] = Pens.Blue;
-                ChScanNum1 = (byte)(ChScanNum1 + 1);
+                ChScanNum1++;
             }
             if (cbxGreenLine1.SelectedIndex > 0 && ChannelStatus1[(cbxGreenLine1.SelectedIndex - 1)] == 0)
             {
                 ChannelStatus1[(cbxGreenLine1.SelectedIndex - 1)] = 1;
                 config1[(cbxGreenLine1.SelectedIndex - 1)] = selectInputRange1;
                 ChannelColor1[(cbxGreenLine1.SelectedIndex - 1)] = Pens.DarkGreen;
-                ChScanNum1 = (byte)(ChScanNum1 + 1);
+                ChScanNum1++;
             }
         }
 
@@ -350,10 +350,10 @@ namespace Function_A
             // The table holds the width of each range. Halving it gives the bipolar limit, and 1
             // << (index / 8) doubles items 8 to 11 back. In the first row, item 0 gives 10 / 2 * 1
             // = 5 V, and item 8 gives 5 / 2 * 2 = 5 V with 0 V at the bottom.
-            lblBoardVUp0.Text = ((InputRangeTable[cbxCardType0.SelectedIndex / 2][cbxInputRange0.SelectedIndex] / 2) * (1 << ((int)cbxInputRange0.SelectedIndex / 8))).ToString() + " V";
+            lblBoardVUp0.Text = ((InputRangeTable[cbxCardType0.SelectedIndex / 2][cbxInputRange0.SelectedIndex] / 2) * (1 << (cbxInputRange0.SelectedIndex / 8))).ToString() + " V";
             if (cbxInputRange0.SelectedIndex < 8)
             {
-                lblBoardVDown0.Text = ((InputRangeTable[cbxCardType0.SelectedIndex / 2][cbxInputRange0.SelectedIndex] / 2) * (1 << ((int)cbxInputRange0.SelectedIndex / 8)) * (-1)).ToString() + " V";
+                lblBoardVDown0.Text = ((InputRangeTable[cbxCardType0.SelectedIndex / 2][cbxInputRange0.SelectedIndex] / 2) * (1 << (cbxInputRange0.SelectedIndex / 8)) * (-1)).ToString() + " V";
                 lblVcenter0.Text = "0V";
             }
             else
@@ -362,10 +362,10 @@ namespace Function_A
                 lblVcenter0.Text = "";
             }
 
-            lblBoardVUp1.Text = ((InputRangeTable[cbxCardType1.SelectedIndex / 2][cbxInputRange1.SelectedIndex] / 2) * (1 << ((int)cbxInputRange1.SelectedIndex / 8))).ToString() + " V";
+            lblBoardVUp1.Text = ((InputRangeTable[cbxCardType1.SelectedIndex / 2][cbxInputRange1.SelectedIndex] / 2) * (1 << (cbxInputRange1.SelectedIndex / 8))).ToString() + " V";
             if (cbxInputRange1.SelectedIndex < 8)
             {
-                lblBoardVDown1.Text = ((InputRangeTable[cbxCardType1.SelectedIndex / 2][cbxInputRange1.SelectedIndex] / 2) * (1 << ((int)cbxInputRange1.SelectedIndex / 8)) * (-1)).ToString() + " V";
+                lblBoardVDown1.Text = ((InputRangeTable[cbxCardType1.SelectedIndex / 2][cbxInputRange1.SelectedIndex] / 2) * (1 << (cbxInputRange1.SelectedIndex / 8)) * (-1)).ToString() + " V";
                 lblVcenter1.Text = "0V";
             }
             else
@@ -409,9 +409,9 @@ namespace Function_A
             SamplingRate0 = (Int16)(8000 / nudSamplingRate0.Value);
             // This is the expected run time in seconds. For example, 500 samples × 3 channels at
             // 10 kHz is 1500 / 10000 = 0.15 s.
-            EstimateTime0 = (float)((float)nudSamplingAmount0.Value * ChScanNum0 / ((float)nudSamplingRate0.Value * 1000));
+            EstimateTime0 = (float)nudSamplingAmount0.Value * ChScanNum0 / ((float)nudSamplingRate0.Value * 1000);
             SamplingRate1 = (Int16)(8000 / nudSamplingRate1.Value);
-            EstimateTime1 = (float)((float)nudSamplingAmount1.Value * ChScanNum1 / ((float)nudSamplingRate1.Value * 1000));
+            EstimateTime1 = (float)nudSamplingAmount1.Value * ChScanNum1 / ((float)nudSamplingRate1.Value * 1000);
             Priority = 2;  // It is an example, you can try other value
             // A single call starts both boards. Each count is samples × channels and matches the
             // length of its buffer.
@@ -497,7 +497,7 @@ namespace Function_A
                 if (ChannelStatus0[Index] == 1)
                 {
                     PictureBox_DrawLines(pbxShow0, ChannelColor0[Index], fbuffer2, (Int32)nudSamplingAmount0.Value * j, (Int32)nudSamplingAmount0.Value);
-                    j = (Int16)(j + 1);
+                    j++;
                 }
             }
             using (Graphics gh1 = pbxShow1.CreateGraphics()) gh1.Clear(pbxShow1.BackColor);
@@ -507,7 +507,7 @@ namespace Function_A
                 if (ChannelStatus1[Index] == 1)
                 {
                     PictureBox_DrawLines(pbxShow1, ChannelColor1[Index], fbuffer3, (Int32)nudSamplingAmount1.Value * j, (Int32)nudSamplingAmount1.Value);
-                    j = (Int16)(j + 1);
+                    j++;
                 }
             }
             Application.DoEvents();
