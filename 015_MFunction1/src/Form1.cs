@@ -58,7 +58,7 @@ namespace M_Function_1
             else
             {
                 ckbBoardEnable1.Checked = true;
-                nudActiveBoard1.Value = (decimal)1;
+                nudActiveBoard1.Value = 1;
             }
 
             lblTotalBoard.Text = TotalBoard.ToString();
@@ -202,8 +202,8 @@ namespace M_Function_1
 
             // For example, 536 px across 200 samples gives 2.68 px per sample. A height of 174 px
             // with Vrange 10 gives 17.4 px per volt, so +5 V lands on the top edge.
-            double MappingWidth = (double)Table.Width / (double)DataNum;
-            double MappingHeight = (double)Table.Height / Vrange;
+            double MappingWidth = (double)Table.Width / DataNum;
+            double MappingHeight = Table.Height / Vrange;
             double ZeroLocation = Table.Height / 2;
 
             //draw Lines on Table.
