@@ -24,8 +24,6 @@ namespace M_Function_2
         short DaNumber;
         short DaWave;
 
-        short DaAmplitude;
-
         
 
         short AdClock;
@@ -93,21 +91,17 @@ namespace M_Function_2
             PointF st, ed;
             st = new PointF();
             ed = new PointF();
-            
-            int Vcenter;
-
 
             Graph.Clear(Table.BackColor);
 
             st.X = 0;
-            st.Y = (float)(Table.Height / 2);
+            st.Y = Table.Height / 2;
             ed.X = Table.Width;
-            ed.Y = (float)(Table.Height / 2);
+            ed.Y = Table.Height / 2;
             Graph.DrawLine(Pens.Black, st.X, st.Y, ed.X, ed.Y);
 
-            double x = (double)((double)(Table.Width) / (double)(DataNum));
-            double y = (double)((double)(Table.Height) / (double)(4095));
-            Vcenter = (int)(Table.Height) / 2;
+            double x = (double)Table.Width / DataNum;
+            double y = Table.Height / 4095.0;
             
             st.X = 0;
             st.Y = (float)(y * (4095 - LineData[StartNum]));
