@@ -107,7 +107,7 @@ namespace MagicScan
             graphics.DrawLine(Pens.Black, p1.X, p1.Y, p2.X, p2.Y);
 
             // The last point lands at Xratio * (DataNum - 1), one step short of the right edge.
-            double Xratio = (double)Table.Width / (double)DataNum;
+            double Xratio = (double)Table.Width / DataNum;
             // Example: with Height 182, value 4095 maps to y 0 and value 0 maps to y 182.
             double Yratio = (double)Table.Height / 4095;
 
