@@ -496,8 +496,8 @@ namespace Pre_trigger
 				return;
 			}
 			lblTotalBoard.Text = TotalBoard.ToString();
-			nudActiveBoard0.Maximum = (decimal)(TotalBoard - 1);
-			nudActiveBoard0.Minimum = new decimal(0);
+			nudActiveBoard0.Maximum = TotalBoard - 1;
+			nudActiveBoard0.Minimum = 0;
 			// Selecting a card type fills cbxInputRange0 through its handler.
 			cbxCardType0.SelectedIndex = 0;
 			cbxJP1Setting0.SelectedIndex = 0;
@@ -532,26 +532,22 @@ namespace Pre_trigger
 			PointF Next;
 			Next = default(PointF);
 			Prev.X = 0f;
-			Prev.Y = (float)(Table.Height / 2);
+			Prev.Y = Table.Height / 2;
 			Next.X = Table.Width;
-			Next.Y = (float)(Table.Height / 2);
+			Next.Y = Table.Height / 2;
 			gs.DrawLine(Pens.Black, Prev.X, Prev.Y, Next.X, Next.Y);
 			double PointSpacing = Table.Width / (double)DataNum;
 			// Maps a 12-bit sample 0–4095 onto the height with 4095 at the top. For example, with
 			// a height of 182, sample 2048 lands at y ≈ 91.
-			double KVolage = Table.Height / 4095.0;
+			double PixelsPerCode = Table.Height / 4095.0;
 			Prev.X = 0f;
-			Prev.Y = (float)(KVolage * (4095 - LineData[0 + StartNum]));
-			checked
+			Prev.Y = (float)(PixelsPerCode * (4095 - LineData[StartNum]));
+			for (i = 1; i <= DataNum - 1; i++)
 			{
-				int loopTo = DataNum - 1;
-				for (i = 1; i <= loopTo; i++)
-				{
-					Next.X = (float)(PointSpacing * i);
-					Next.Y = (float)(KVolage * (4095 - LineData[i + StartNum]));
-					gs.DrawLine(LineColor, Prev.X, Prev.Y, Next.X, Next.Y);
-					Prev = Next;
-				}
+				Next.X = (float)(PointSpacing * i);
+				Next.Y = (float)(PixelsPerCode * (4095 - LineData[i + StartNum]));
+				gs.DrawLine(LineColor, Prev.X, Prev.Y, Next.X, Next.Y);
+				Prev = Next;
 			}
 			gs.Dispose();
 		}
@@ -559,40 +555,37 @@ namespace Pre_trigger
 		private void cbxCardType0_SelectedIndexChanged(object sender, EventArgs e)
 		{
 			cbxInputRange0.Items.Clear();
-			checked
+			if (cbxCardType0.SelectedIndex < 2)
 			{
-				if (cbxCardType0.SelectedIndex < 2)
-				{
-					cbxInputRange0.Items.Add("    -5 ~ +5");
-					cbxInputRange0.Items.Add("  -2.5 ~ +2.5");
-					cbxInputRange0.Items.Add(" -1.25 ~ +1.25");
-					cbxInputRange0.Items.Add("-0.625 ~ +0.625");
-					cbxInputRange0.Items.Add("   -10 ~ +10");
-					cbxInputRange0.Items.Add("    -5 ~ +5");
-					cbxInputRange0.Items.Add("  -2.5 ~ +2.5");
-					cbxInputRange0.Items.Add(" -1.25 ~ +1.25");
-					cbxInputRange0.Items.Add("     0 ~ +5");
-					cbxInputRange0.Items.Add("     0 ~ +2.5");
-					cbxInputRange0.Items.Add("     0 ~ +1.25");
-					cbxInputRange0.Items.Add("     0 ~ +0.625");
-				}
-				else
-				{
-					cbxInputRange0.Items.Add("    -5 ~ +5");
-					cbxInputRange0.Items.Add("  -0.5 ~ +0.5");
-					cbxInputRange0.Items.Add(" -0.05 ~ +0.05");
-					cbxInputRange0.Items.Add("-0.005 ~ +0.005");
-					cbxInputRange0.Items.Add("   -10 ~ +10");
-					cbxInputRange0.Items.Add("    -1 ~ +1");
-					cbxInputRange0.Items.Add("  -0.1 ~ +0.1");
-					cbxInputRange0.Items.Add(" -0.01 ~ +0.01");
-					cbxInputRange0.Items.Add("     0 ~ +5");
-					cbxInputRange0.Items.Add("     0 ~ 0.5");
-					cbxInputRange0.Items.Add("     0 ~ 0.05");
-					cbxInputRange0.Items.Add("     0 ~ 0.005");
-				}
-				cbxInputRange0.SelectedIndex = 0;
+				cbxInputRange0.Items.Add("    -5 ~ +5");
+				cbxInputRange0.Items.Add("  -2.5 ~ +2.5");
+				cbxInputRange0.Items.Add(" -1.25 ~ +1.25");
+				cbxInputRange0.Items.Add("-0.625 ~ +0.625");
+				cbxInputRange0.Items.Add("   -10 ~ +10");
+				cbxInputRange0.Items.Add("    -5 ~ +5");
+				cbxInputRange0.Items.Add("  -2.5 ~ +2.5");
+				cbxInputRange0.Items.Add(" -1.25 ~ +1.25");
+				cbxInputRange0.Items.Add("     0 ~ +5");
+				cbxInputRange0.Items.Add("     0 ~ +2.5");
+				cbxInputRange0.Items.Add("     0 ~ +1.25");
+				cbxInputRange0.Items.Add("     0 ~ +0.625");
 			}
+			else
+			{
+				cbxInputRange0.Items.Add("    -5 ~ +5");
+				cbxInputRange0.Items.Add("  -0.5 ~ +0.5");
+				cbxInputRange0.Items.Add(" -0.05 ~ +0.05");
+				cbxInputRange0.Items.Add("-0.005 ~ +0.005");
+				cbxInputRange0.Items.Add("   -10 ~ +10");
+				cbxInputRange0.Items.Add("    -1 ~ +1");
+				cbxInputRange0.Items.Add("  -0.1 ~ +0.1");
+				cbxInputRange0.Items.Add(" -0.01 ~ +0.01");
+				cbxInputRange0.Items.Add("     0 ~ +5");
+				cbxInputRange0.Items.Add("     0 ~ 0.5");
+				cbxInputRange0.Items.Add("     0 ~ 0.05");
+				cbxInputRange0.Items.Add("     0 ~ 0.005");
+			}
+			cbxInputRange0.SelectedIndex = 0;
 		}
 
 		private void cbxJP1Setting0_SelectedIndexChanged(object sender, EventArgs e)
@@ -603,21 +596,17 @@ namespace Pre_trigger
 			cbxRedLine0.Items.Add("EMPTY");
 			cbxBlueLine0.Items.Add("EMPTY");
 			cbxGreenLine0.Items.Add("EMPTY");
-			checked
+			// Single-End lists channels 0–15 and Differential lists 0–7. Item 0 is "EMPTY", so
+			// the channel number is the index minus 1.
+			for (int i = 0; i <= 15 - 8 * cbxJP1Setting0.SelectedIndex; i++)
 			{
-				// Single-End lists channels 0–15 and Differential lists 0–7. Item 0 is "EMPTY", so
-				// the channel number is the index minus 1.
-				int loopTo = 15 - 8 * cbxJP1Setting0.SelectedIndex;
-				for (int i = 0; i <= loopTo; i++)
-				{
-					cbxRedLine0.Items.Add("Channel  " + i.ToString());
-					cbxBlueLine0.Items.Add("Channel  " + i.ToString());
-					cbxGreenLine0.Items.Add("Channel  " + i.ToString());
-				}
-				cbxRedLine0.SelectedIndex = 1;
-				cbxBlueLine0.SelectedIndex = 0;
-				cbxGreenLine0.SelectedIndex = 0;
+				cbxRedLine0.Items.Add("Channel  " + i.ToString());
+				cbxBlueLine0.Items.Add("Channel  " + i.ToString());
+				cbxGreenLine0.Items.Add("Channel  " + i.ToString());
 			}
+			cbxRedLine0.SelectedIndex = 1;
+			cbxBlueLine0.SelectedIndex = 0;
+			cbxGreenLine0.SelectedIndex = 0;
 		}
 
 		private void cbxAdvancedSetting0_CheckedChanged(object sender, EventArgs e)
@@ -657,7 +646,7 @@ namespace Pre_trigger
 				fbuffer0 = new short[(int)nudSamplingAmount0.Value * LineCount];
 				int i = 0;
 				// Zeroes all three channel blocks before each scan.
-				while ((decimal)i <= Decimal.Subtract(nudSamplingAmount0.Value * LineCount, 1m))
+				while (i <= nudSamplingAmount0.Value * LineCount - 1)
 				{
 					fbuffer0[i] = 0;
 					i++;
@@ -729,7 +718,7 @@ namespace Pre_trigger
 					MessageBox.Show("The Return Error Code = " + RetValue.ToString());
 				}
 				// 8000 divided by the rate in kHz. For example, 100 kHz gives 80.
-				SamplingRate = (short)Decimal.Divide(new decimal(8000), nudSamplingRate0.Value);
+				SamplingRate = (short)(8000 / nudSamplingRate0.Value);
 				RetValue = P180X.StartScanPreTrg(SamplingRate, (int)nudSamplingAmount0.Value, Priority);
 				if (RetValue != 0)
 				{
