@@ -27,7 +27,7 @@ Public Class Form1
     End Sub
 
     Private Sub btnWriteSRAM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWriteSRAM.Click
-        Dim dwRet, dwMode, dwOffset, dwData, i, j As Integer
+        Dim dwRet, dwMode, dwOffset, dwData As Integer
 
         dwBoardNo = 1 '1 For board 1
         ' The board is opened only when its status reads 0. Any other status goes straight to the
@@ -59,11 +59,11 @@ Public Class Form1
                 dwRet = PCIM512.PCIM512_WriteSramByte(dwBoardNo, dwOffset, CType(dwData And &HFF, Byte))
             Case 2
                 ' Keeps the low 16 bits, so a5a5a5a5 writes a5a5.
-                dwRet = PCIM512.PCIM512_WriteSramWord(dwBoardNo, dwOffset, CType(dwData And &HFFFF, Integer))
+                dwRet = PCIM512.PCIM512_WriteSramWord(dwBoardNo, dwOffset, dwData And &HFFFF)
             Case 3
                 ' &HFFFFFFFF is the Integer -1 in VB, so this mask keeps all 32 bits: a5a5a5a5
                 ' passes unchanged.
-                dwRet = PCIM512.PCIM512_WriteSramDword(dwBoardNo, dwOffset, CType(dwData And &HFFFFFFFF, Integer))
+                dwRet = PCIM512.PCIM512_WriteSramDword(dwBoardNo, dwOffset, dwData And &HFFFFFFFF)
         End Select
         If (dwRet <> 0) Then
             MessageBox.Show("Write SRAM error on Board " & dwBoardNo.ToString)
@@ -96,9 +96,9 @@ Public Class Form1
             Case 1
                 dwRet = PCIM512.PCIM512_WriteSramByte(dwBoardNo, dwOffset, CType(dwData And &HFF, Byte))
             Case 2
-                dwRet = PCIM512.PCIM512_WriteSramWord(dwBoardNo, dwOffset, CType(dwData And &HFFFF, Integer))
+                dwRet = PCIM512.PCIM512_WriteSramWord(dwBoardNo, dwOffset, dwData And &HFFFF)
             Case 3
-                dwRet = PCIM512.PCIM512_WriteSramDword(dwBoardNo, dwOffset, CType(dwData And &HFFFFFFFF, Integer))
+                dwRet = PCIM512.PCIM512_WriteSramDword(dwBoardNo, dwOffset, dwData And &HFFFFFFFF)
         End Select
         If (dwRet <> 0) Then
             MessageBox.Show("Write SRAM error on Board " & dwBoardNo.ToString)
@@ -108,7 +108,7 @@ Public Class Form1
     End Sub
 
     Private Sub btnReadSRAM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReadSRAM.Click
-        Dim dwRet, dwMode, dwOffset, i, j As Integer
+        Dim dwRet, dwMode, dwOffset As Integer
         Dim DataByte As Byte
         Dim DataWord As Int16
         Dim DataDword As Integer
