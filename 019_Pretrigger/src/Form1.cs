@@ -641,16 +641,9 @@ namespace Pre_trigger
 			int LineCount = 3;
 			while (btnActive.Text == "Stop")
 			{
-				// Sized on each pass, so a sampling amount changed during a scan takes effect on
-				// the next one.
+				// Made anew on each pass, so all three channel blocks start at zero and a sampling
+				// amount changed during a scan takes effect on the next one.
 				fbuffer0 = new short[(int)nudSamplingAmount0.Value * LineCount];
-				int i = 0;
-				// Zeroes all three channel blocks before each scan.
-				while (i <= nudSamplingAmount0.Value * LineCount - 1)
-				{
-					fbuffer0[i] = 0;
-					i++;
-				}
 				RetValue = P180X.ActiveBoard((short)nudActiveBoard0.Value);
 				if (RetValue != 0)
 				{
